@@ -10,6 +10,9 @@ namespace SB100BPCLib
     using System.Security;
     
     
+    // _DSB100BPC stands twice: Interop.SB100BPCLib.cs holds the fuller copy (it adds AboutBox,
+    // DispId -552), and that copy is the one built. This one stays out unless the symbol is defined.
+#if SB100BPCLIB_PIA_DSB100BPC
     /// <summary>
     /// Keep members in this order and keep each DispId. There is no InterfaceType attribute, so the
     /// runtime treats this ComImport interface as dual. Slot order then matters as much as the
@@ -383,6 +386,7 @@ namespace SB100BPCLib
         [DispIdAttribute(43)]
         void Disconnect();
     }
+#endif
     
     /// <summary>
     /// Implements the empty events interface, so it receives no calls of its own. The constructor
@@ -442,6 +446,38 @@ namespace SB100BPCLib
         {
             this.Finalize();
             System.GC.SuppressFinalize(this);
+        }
+
+        /// <summary>
+        /// Called by Dispose. Unadvises every sink still registered and releases the connection
+        /// point. C# cannot call object.Finalize, so this method of the same name is what Dispose
+        /// reaches; it is no destructor, and the garbage collector does not call it.
+        /// </summary>
+#pragma warning disable 465
+        public void Finalize()
+#pragma warning restore 465
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    foreach (_DSB100BPCEvents_SinkHelper sink in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            catch (Exception)
+            {
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
         }
     }
     

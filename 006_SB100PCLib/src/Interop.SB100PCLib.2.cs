@@ -13,6 +13,19 @@ namespace SB100PCLib
     public interface _DSB100PC
     {
         /// <summary>
+        /// Properties of the control, read and written by AxSB100PC (its members of the same name carry
+        /// the same DispIds).
+        /// </summary>
+        [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+        int CommPort { get; set; }
+        
+        [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+        bool ReadMark { get; set; }
+        
+        [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+        int Baudrate { get; set; }
+        
+        /// <summary>
         /// PreserveSig keeps the method's own return value as the result, so a false here does not
         /// raise an exception. The Struct marshaling sends the enroll data as a VARIANT by
         /// reference, so the callee may replace it with a value of a different type. Callers should

@@ -15,6 +15,16 @@ namespace SB100PCLib
 	[ComSourceInterfaces("SB100PCLib._DSB100PCEvents\0\0")]
 	public class SB100PCClass : SB100PC, _DSB100PC, _DSB100PCEvents_Event
 	{
+		/// <summary>
+		/// Properties of _DSB100PC, DispIds 1 to 3.
+		/// </summary>
+		[DispId(1)]
+		public extern virtual int CommPort { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(2)]
+		public extern virtual bool ReadMark { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(3)]
+		public extern virtual int Baudrate { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+
 
 		/// <summary>
 		/// Each member pairs InternalCall with a DispId. The DispId must equal the dispatch ID in
@@ -463,5 +473,10 @@ namespace SB100PCLib
 		/// events on.
 		/// </summary>
 		public virtual extern event __DSB100PCEvents_OnLogWatchEventHandler OnLogWatch;
+
+		/// <summary>
+		/// The one event of the source interface _DSB100PCEvents, which _DSB100PCEvents_Event declares.
+		/// </summary>
+		public virtual extern event _DSB100PCEvents_OnReceiveEventEventHandler OnReceiveEvent;
 	}
 }
