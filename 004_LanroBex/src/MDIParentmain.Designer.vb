@@ -21,6 +21,7 @@ Partial Class MDIParentmain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -34,9 +35,16 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
+        '
+        'mnuHome
+        '
+        Me.mnuHome.Name = "mnuHome"
+        Me.mnuHome.Size = New System.Drawing.Size(180, 22)
+        Me.mnuHome.Text = "Home"
         '
         'MDIParentmain
         '
@@ -57,5 +65,6 @@ Partial Class MDIParentmain
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
 
 End Class

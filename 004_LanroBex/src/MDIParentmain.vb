@@ -8,4 +8,8 @@ Public Class MDIParentmain
         f.Show()
     End Sub
 
+    Private Sub mnuHome_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHome.Click
+        OpenChild(New frm_home)
+    End Sub
+
 End Class
