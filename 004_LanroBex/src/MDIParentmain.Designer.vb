@@ -22,6 +22,7 @@ Partial Class MDIParentmain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -35,7 +36,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -45,6 +46,12 @@ Partial Class MDIParentmain
         Me.mnuHome.Name = "mnuHome"
         Me.mnuHome.Size = New System.Drawing.Size(180, 22)
         Me.mnuHome.Text = "Home"
+        '
+        'mnuAddtime
+        '
+        Me.mnuAddtime.Name = "mnuAddtime"
+        Me.mnuAddtime.Size = New System.Drawing.Size(180, 22)
+        Me.mnuAddtime.Text = "ลืมลงเวลา เข้า/ออก"
         '
         'MDIParentmain
         '
@@ -66,5 +73,6 @@ Partial Class MDIParentmain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -12,4 +12,8 @@ Public Class MDIParentmain
         OpenChild(New frm_home)
     End Sub
 
+    Private Sub mnuAddtime_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAddtime.Click
+        OpenChild(New Dai_addtime)
+    End Sub
+
 End Class
