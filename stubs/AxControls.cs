@@ -17,7 +17,7 @@ namespace LanroBex.Stubs
 namespace AxSBXPCLib
 {
     /// <summary>Stand-in for the SBXPC terminal control.</summary>
-    public class AxSBXPC : LanroBex.Stubs.HostedControl
+    public partial class AxSBXPC : LanroBex.Stubs.HostedControl
     {
         public void DotNET() { }
     }
