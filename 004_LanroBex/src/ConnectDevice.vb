@@ -2,7 +2,7 @@ Module ConnectDevice
     ''' <summary>
     ''' Shared by the whole module and overwritten on every ConnectG6 call.
     ''' </summary>
-    Dim nHandleindex As Integer
+    Public nHandleindex As Integer
 
     Public Function ConnectG6(ByVal sIP As String, ByVal sMachine As Integer, ByVal sPort As Integer) As Boolean
         Try
