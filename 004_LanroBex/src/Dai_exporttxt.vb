@@ -34,6 +34,41 @@ Partial Public Class Dai_exporttxt
     Dim TestLoan As Loan
     Dim _td As Integer
 
+    ''' <summary>
+    ''' The grid whose columns the dialog offers as fields; its callers set it before ShowDialog.
+    ''' </summary>
+    Public Property dgview As System.Windows.Forms.DataGridView
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Dai_exporttxt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        _ReadConfig()
+    End Sub
+
+    Private Sub RadioButton_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged, RadioButton4.CheckedChanged
+        partExport()
+    End Sub
+
+    ''' <summary>
+    ''' Splits a path at its backslashes and joins the parts again with one backslash each.
+    ''' </summary>
+    Public Function SplitText(ByVal text As String) As String
+        Return String.Join("\", text.Split(New Char() {"\"c}, StringSplitOptions.RemoveEmptyEntries))
+    End Function
+
+    ''' <summary>
+    ''' Lists the columns of the handed grid as the fields to choose from.
+    ''' </summary>
+    Public Sub Export_advance()
+        ListBox1.Items.Clear()
+        ListBox2.Items.Clear()
+        For Each col As System.Windows.Forms.DataGridViewColumn In dgview.Columns
+            ListBox1.Items.Add(col.HeaderText)
+        Next
+    End Sub
+
     Public Sub partExport()
         Try
             If Not RadioButton1.Checked And Not RadioButton2.Checked And Not RadioButton3.Checked And Not RadioButton4.Checked Then

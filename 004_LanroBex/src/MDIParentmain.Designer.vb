@@ -21,6 +21,7 @@ Partial Class MDIParentmain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -37,6 +38,12 @@ Partial Class MDIParentmain
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
+        Me.mnuScreens.DropDownItems.Add(Me.mnuExportText)
+        '
+        'mnuExportText
+        '
+        Me.mnuExportText.Name = "mnuExportText"
+        Me.mnuExportText.Text = "Export Text"
         '
         'MDIParentmain
         '
@@ -57,5 +64,6 @@ Partial Class MDIParentmain
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
 
 End Class

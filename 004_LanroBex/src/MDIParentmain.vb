@@ -8,4 +8,8 @@ Public Class MDIParentmain
         f.Show()
     End Sub
 
+    Private Sub mnuExportText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExportText.Click
+        OpenChild(New frm_ExportText)
+    End Sub
+
 End Class

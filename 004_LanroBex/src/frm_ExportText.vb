@@ -35,8 +35,8 @@ Partial Public Class frm_ExportText
                 Try
                     ' Each export gets a new dialog, which receives a reference to the grid, so it
                     ' reads the rows the tab shows at that moment.
-                    Dim f As New Dai_ExportSelect
-                    f.dgviewexcel = Me.DataGridView1
+                    Dim f As New Dai_exporttxt
+                    f.dgview = Me.DataGridView1
                     ' ShowDialog is modal, so this handler returns only after the export dialog is
                     ' closed.
                     f.ShowDialog()
@@ -46,16 +46,16 @@ Partial Public Class frm_ExportText
 
             Case 1
                 Try
-                    Dim f As New Dai_ExportSelect
-                    f.dgviewexcel = Me.DataGridView2
+                    Dim f As New Dai_exporttxt
+                    f.dgview = Me.DataGridView2
                     f.ShowDialog()
 
                 Catch ex As Exception
                 End Try
             Case 2
                 Try
-                    Dim f As New Dai_ExportSelect
-                    f.dgviewexcel = Me.DataGridView5
+                    Dim f As New Dai_exporttxt
+                    f.dgview = Me.DataGridView5
                     f.ShowDialog()
 
                 Catch ex As Exception
@@ -67,7 +67,7 @@ Partial Public Class frm_ExportText
     ''' The advanced export always uses DataGridView1, whatever tab is selected.
     ''' </summary>
     Private Sub btsendto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btsendto.Click
-        Dim f As New Dai_Exportadvance
+        Dim f As New Dai_exporttxt
         f.dgview = Me.DataGridView1
         f.ShowDialog()
     End Sub
