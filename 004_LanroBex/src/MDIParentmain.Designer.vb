@@ -21,6 +21,7 @@ Partial Class MDIParentmain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -35,14 +36,21 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuExportText})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
-        Me.mnuScreens.DropDownItems.Add(Me.mnuExportText)
+        '
+        'mnuHome
+        '
+        Me.mnuHome.Name = "mnuHome"
+        Me.mnuHome.Size = New System.Drawing.Size(180, 22)
+        Me.mnuHome.Text = "Home"
         '
         'mnuExportText
         '
         Me.mnuExportText.Name = "mnuExportText"
+        Me.mnuExportText.Size = New System.Drawing.Size(180, 22)
         Me.mnuExportText.Text = "Export Text"
         '
         'MDIParentmain
@@ -64,6 +72,7 @@ Partial Class MDIParentmain
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -8,6 +8,10 @@ Public Class MDIParentmain
         f.Show()
     End Sub
 
+    Private Sub mnuHome_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHome.Click
+        OpenChild(New frm_home)
+    End Sub
+
     Private Sub mnuExportText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExportText.Click
         OpenChild(New frm_ExportText)
     End Sub
