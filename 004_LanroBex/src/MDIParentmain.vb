@@ -12,6 +12,10 @@ Public Class MDIParentmain
         OpenChild(New frm_home)
     End Sub
 
+    Private Sub mnuAddtime_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAddtime.Click
+        OpenChild(New Dai_addtime)
+    End Sub
+
     Private Sub mnuExportText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExportText.Click
         OpenChild(New frm_ExportText)
     End Sub
