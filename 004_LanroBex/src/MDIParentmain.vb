@@ -16,4 +16,8 @@ Public Class MDIParentmain
         OpenChild(New Dai_addtime)
     End Sub
 
+    Private Sub mnuExportText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExportText.Click
+        OpenChild(New frm_ExportText)
+    End Sub
+
 End Class
