@@ -23,6 +23,7 @@ Partial Class MDIParentmain
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -36,7 +37,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -52,6 +53,12 @@ Partial Class MDIParentmain
         Me.mnuAddtime.Name = "mnuAddtime"
         Me.mnuAddtime.Size = New System.Drawing.Size(180, 22)
         Me.mnuAddtime.Text = "ลืมลงเวลา เข้า/ออก"
+        '
+        'mnuExportText
+        '
+        Me.mnuExportText.Name = "mnuExportText"
+        Me.mnuExportText.Size = New System.Drawing.Size(180, 22)
+        Me.mnuExportText.Text = "Export Text"
         '
         'MDIParentmain
         '
@@ -74,5 +81,6 @@ Partial Class MDIParentmain
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
 
 End Class
