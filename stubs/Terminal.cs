@@ -6,7 +6,7 @@ using System.Runtime.InteropServices;
 namespace LanroBex.Stubs
 {
     /// <summary>The stand-in terminal: users, their enrolments and templates, and attendance logs.</summary>
-    public static class Terminal
+    public static partial class Terminal
     {
         const string Lib = "LanroTerminal";
 

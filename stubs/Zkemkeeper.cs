@@ -5,7 +5,7 @@ using LanroBex.Stubs;
 namespace zkemkeeper
 {
     /// <summary>Stand-in for the zkemkeeper terminal object: Read... loads, Get... walks one record per call.</summary>
-    public class CZKEM
+    public partial class CZKEM
     {
         bool connected;
         int userPos, logPos, errorCode;

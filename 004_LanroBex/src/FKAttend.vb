@@ -63,6 +63,18 @@ Module FKAttend
     Public Function FK_GetGeneralLogData(ByVal anHandleIndex As Integer, ByRef apnEnrollNumber As Integer, ByRef apnVerifyMode As Integer, ByRef apnInOutMode As Integer, <System.Runtime.InteropServices.Out()> ByRef apnDateTime As Date) As Integer
     End Function
 
+    <System.Runtime.InteropServices.DllImportAttribute("FKAttend.dll")> _
+    Public Function FK_GetDeviceTime(ByVal anHandleIndex As Integer, <System.Runtime.InteropServices.Out()> ByRef apnDateTime As Date) As Integer
+    End Function
+
+    <System.Runtime.InteropServices.DllImportAttribute("FKAttend.dll")> _
+    Public Function FK_SetDeviceTime(ByVal anHandleIndex As Integer, ByVal anDateTime As Date) As Integer
+    End Function
+
+    <System.Runtime.InteropServices.DllImportAttribute("FKAttend.dll")> _
+    Public Function FK_DeleteEnrollData(ByVal anHandleIndex As Integer, ByVal anEnrollNumber As Integer, ByVal anBackupNumber As Integer) As Integer
+    End Function
+
     ''' <summary>
     ''' The text for a result code of the FK_ functions.
     ''' </summary>

@@ -24,6 +24,7 @@ Partial Class MDIParentmain
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuMachine = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -37,7 +38,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText, Me.mnuMachine})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -59,6 +60,12 @@ Partial Class MDIParentmain
         Me.mnuExportText.Name = "mnuExportText"
         Me.mnuExportText.Size = New System.Drawing.Size(180, 22)
         Me.mnuExportText.Text = "Export Text"
+        '
+        'mnuMachine
+        '
+        Me.mnuMachine.Name = "mnuMachine"
+        Me.mnuMachine.Size = New System.Drawing.Size(180, 22)
+        Me.mnuMachine.Text = "เครื่องบันทึกเวลา"
         '
         'MDIParentmain
         '
@@ -82,5 +89,6 @@ Partial Class MDIParentmain
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMachine As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -20,4 +20,8 @@ Public Class MDIParentmain
         OpenChild(New frm_ExportText)
     End Sub
 
+    Private Sub mnuMachine_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuMachine.Click
+        OpenChild(New frm_machine)
+    End Sub
+
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The program's UI strings, read by the forms as mdtext.mNNN or as bare mNNN. Each caption is the
-''' text the designer gives the control it labels; the messages are the download dialogs'.
+''' text the designer gives the control it labels; the messages are the download dialogs' and the machines screen's.
 ''' </summary>
 Module mdtext
     Public m2 As String = "ช่วงเวลาทำงาน"
@@ -49,4 +49,7 @@ Module mdtext
     Public txtNameTh As String = " ชื่อ:"
     Public txtFingerIndexTH As String = " รหัสลายนิ้วมือ    : "
     Public txtDateTime As String = " วันที่ :"
+    Public txtSelectMachine As String = "กรุณาเลือกเครื่องบันทึกเวลา"
+    Public txtSelectGroup As String = "กรุณาเลือกกลุ่ม"
+    Public txtSelectUser As String = "กรุณาเลือกผู้ใช้"
 End Module

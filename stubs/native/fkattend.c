@@ -67,3 +67,31 @@ int FK_GetGeneralLogData(int handle, int *enroll, int *verify, int *inout, doubl
     *when = era_days - 693899 + (h * 60 + mi) / 1440.0;
     return RUN_SUCCESS;
 }
+
+/* The clock's time, as an OLE Automation date both ways. */
+int FK_GetDeviceTime(int handle, double *when)
+{
+    int y, m, d, h, mi, s, wd;
+    if (!connected) return RUNERR_NO_OPEN_COMM;
+    term_get_time(&y, &m, &d, &h, &mi, &s, &wd);
+    y -= m <= 2;
+    long era_days = 365L * y + y / 4 - y / 100 + y / 400 + (153 * (m + (m > 2 ? -3 : 9)) + 2) / 5 + d - 1;
+    *when = era_days - 693899 + ((h * 60 + mi) * 60 + s) / 86400.0;
+    return RUN_SUCCESS;
+}
+
+int FK_SetDeviceTime(int handle, double when)
+{
+    if (!connected) return RUNERR_NO_OPEN_COMM;
+    long days = (long)when + 2415019 + 32044; /* Julian day number, then to the civil date */
+    long a = (4 * days + 3) / 146097, b = days - 146097 * a / 4, c = (4 * b + 3) / 1461, e = b - 1461 * c / 4, m = (5 * e + 2) / 153;
+    int secs = (int)((when - (long)when) * 86400 + 0.5);
+    term_set_time(100 * a + c - 4800 + m / 10, m + 3 - 12 * (m / 10), e - (153 * m + 2) / 5 + 1, secs / 3600, secs / 60 % 60, secs % 60);
+    return RUN_SUCCESS;
+}
+
+int FK_DeleteEnrollData(int handle, int enroll, int backup)
+{
+    if (!connected) return RUNERR_NO_OPEN_COMM;
+    return term_delete_user(enroll) ? RUN_SUCCESS : RUNERR_DATAARRAY_NONE;
+}

@@ -1,6 +1,7 @@
 /* Stand-in for SBXPCDLL.dll, the G8 clocks' C SDK that the program declares in callGseries8:
    walks the stand-in terminal (terminal.c). */
 #include <string.h>
+#include <time.h>
 #include "terminal.h"
 
 static int connected, user_pos, log_pos;
@@ -58,4 +59,28 @@ int GetUserName(int device_kind, int machine, int enroll, int emachine, char **n
     if (!n) return 0;
     *name = strdup(n);
     return 1;
+}
+
+int GetDeviceTime(int machine, int *year, int *month, int *day, int *hour, int *minute, int *weekday)
+{
+    int second;
+    if (!connected) return 0;
+    term_get_time(year, month, day, hour, minute, &second, weekday);
+    return 1;
+}
+
+/* Sets the clock to the computer's time. */
+int SetDeviceTime(int machine)
+{
+    time_t t = time(NULL);
+    struct tm tm;
+    if (!connected) return 0;
+    localtime_r(&t, &tm);
+    term_set_time(tm.tm_year + 1900, tm.tm_mon + 1, tm.tm_mday, tm.tm_hour, tm.tm_min, tm.tm_sec);
+    return 1;
+}
+
+int DeleteEnrollData(int machine, int enroll, int emachine, int backup)
+{
+    return connected && term_delete_user(enroll);
 }

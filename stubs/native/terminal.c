@@ -8,6 +8,7 @@
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
+#include <time.h>
 #include "terminal.h"
 
 #define MAXREC 256
@@ -20,13 +21,14 @@ static struct user users[MAXREC];
 static struct tmpl tmpls[MAXREC];
 static struct glog logs[MAXREC];
 static int nusers, ntmpls, nlogs;
+static time_t clock_offset; /* the clock's time less the computer's */
 static pthread_once_t loaded = PTHREAD_ONCE_INIT;
 
 static void load(void)
 {
     Dl_info info;
     char path[4096], line[1024];
-    int n;
+    int n, y, mo, d, h, mi;
     if (!dladdr((void *)load, &info)) return;
     snprintf(path, sizeof path, "%s", info.dli_fname);
     snprintf(line, sizeof line, "%s/terminal.txt", dirname(path));
@@ -46,6 +48,8 @@ static void load(void)
         } else if (nlogs < MAXREC && sscanf(line, "log %d %d %d %d-%d-%d %d:%d", &g->enroll, &g->verify, &g->inout,
                                             &g->year, &g->month, &g->day, &g->hour, &g->minute) == 8) {
             nlogs++;
+        } else if (sscanf(line, "clock %d-%d-%d %d:%d", &y, &mo, &d, &h, &mi) == 5) {
+            term_set_time(y, mo, d, h, mi, 0);
         }
     }
     fclose(f);
@@ -128,4 +132,46 @@ int term_log(int i, int *enroll, int *verify, int *inout, int *year, int *month,
     *enroll = g->enroll; *verify = g->verify; *inout = g->inout;
     *year = g->year; *month = g->month; *day = g->day; *hour = g->hour; *minute = g->minute;
     return 1;
+}
+
+/* Takes the user off the clock, with the user's templates. */
+int term_delete_user(int enroll)
+{
+    int i = 0, j, k = 0;
+    while (i < term_user_count() && users[i].enroll != enroll) i++;
+    if (i == nusers) return 0;
+    memmove(&users[i], &users[i + 1], (nusers - i - 1) * sizeof users[0]);
+    nusers--;
+    for (j = 0; j < ntmpls; j++)
+        if (tmpls[j].enroll != enroll) tmpls[k++] = tmpls[j];
+    ntmpls = k;
+    return 1;
+}
+
+/* The clock's date and time: the computer's, moved by what was set (or seeded as "clock"). */
+void term_get_time(int *year, int *month, int *day, int *hour, int *minute, int *second, int *weekday)
+{
+    pthread_once(&loaded, load);
+    time_t t = time(NULL) + clock_offset;
+    struct tm tm;
+    localtime_r(&t, &tm);
+    *year = tm.tm_year + 1900; *month = tm.tm_mon + 1; *day = tm.tm_mday;
+    *hour = tm.tm_hour; *minute = tm.tm_min; *second = tm.tm_sec; *weekday = tm.tm_wday;
+}
+
+void term_set_time(int year, int month, int day, int hour, int minute, int second)
+{
+    struct tm tm = {0};
+    tm.tm_year = year - 1900; tm.tm_mon = month - 1; tm.tm_mday = day;
+    tm.tm_hour = hour; tm.tm_min = minute; tm.tm_sec = second; tm.tm_isdst = -1;
+    clock_offset = mktime(&tm) - time(NULL);
+}
+
+/* Back to the seed: what the program wrote is dropped (for tests that change the terminal). */
+void term_reset(void)
+{
+    pthread_once(&loaded, load);
+    nusers = ntmpls = nlogs = 0;
+    clock_offset = 0;
+    load();
 }
