@@ -270,7 +270,8 @@ Partial Class Dai_downloadG8
         'DataGridViewCheckBoxColumn3
         '
         Me.DataGridViewCheckBoxColumn3.FillWeight = 20.0!
-        Me.DataGridViewCheckBoxColumn3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        ' Mono's check-box cells refuse FlatStyle.Popup and throw; Flat is the nearest look they take.
+        Me.DataGridViewCheckBoxColumn3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.DataGridViewCheckBoxColumn3.HeaderText = ""
         Me.DataGridViewCheckBoxColumn3.MinimumWidth = 15
         Me.DataGridViewCheckBoxColumn3.Name = "DataGridViewCheckBoxColumn3"

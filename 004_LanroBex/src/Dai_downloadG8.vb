@@ -40,6 +40,7 @@ Partial Public Class Dai_downloadG8
     Dim callzk As New Zkmodule
     Private bIsConnectedZk As Boolean
     Private bIsConnectedGseries As Boolean
+    Private btConnectG8 As Boolean
     Private axCZKEM1 As New zkemkeeper.CZKEM
 
     Private axSeries2 As New callSeries2
@@ -85,6 +86,10 @@ Partial Public Class Dai_downloadG8
 
     Private Sub Dai_downloadG8_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Try
+            ' Under Mono a hidden control gets its window on the thread that first shows it, and its
+            ' InvokeRequired then sends the Set... helpers round in a loop; the marquee's window is made
+            ' here, on the dialog's own thread.
+            Dim progressHandle As IntPtr = ProgressBar1.Handle
             CallUSER()
             Application.DoEvents()
 
@@ -998,6 +1003,20 @@ ex:
             Next
         Catch ex As Exception
         End Try
+    End Sub
+    ''' <summary>
+    ''' Ticks column index of every row, so each listed user starts selected. Called from worker
+    ''' threads, so it marshals itself like the Set... helpers.
+    ''' </summary>
+    Private Sub GridCheckTrue(ByVal obj As DataGridView, ByVal index As Integer)
+        If obj.InvokeRequired Then
+            Dim d As New GridCheck(AddressOf GridCheckTrue)
+            Me.Invoke(d, New Object() {obj, index})
+        Else
+            For i As Integer = 0 To obj.Rows.Count - 1 Step 1
+                obj.Rows(i).Cells(index).Value = True
+            Next
+        End If
     End Sub
 
 
@@ -1943,5 +1962,6 @@ lableex:
     Public Delegate Sub ProgressEnable(ByVal [text] As Boolean, ByVal obj As ProgressBar)
     Public Delegate Sub GroupboxEnable(ByVal [text] As Boolean, ByVal obj As GroupBox)
     Public Delegate Sub SetGridCallbackRealtime(ByVal [text1] As DataTable, ByVal obj1 As DataGridView)
+    Public Delegate Sub GridCheck(ByVal obj As DataGridView, ByVal index As Integer)
 
 End Class

@@ -52,6 +52,10 @@ Public Class Dai_downloadZk
     ''' </summary>
     Private Sub Dai_downloadZk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' Under Mono a hidden control gets its window on the thread that first shows it, and its
+            ' InvokeRequired then sends the Set... helpers round in a loop; the marquee's window is made
+            ' here, on the dialog's own thread.
+            Dim progressHandle As IntPtr = ProgressBar1.Handle
             CallUSER()
         Catch ex As Exception
 
