@@ -54,7 +54,7 @@ Partial Public Class Dai_Optionshift
     ''' separate Try blocks, so a labeling failure still lets the schedules load. Errors in either
     ''' step are swallowed and the form opens anyway.
     ''' </summary>
-    Private Sub Dai_Optionshift_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Dai_Optionshift_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' One exception here, such as Tab3 having fewer than seven pages or a grid having fewer
         ' than three columns, skips every label after it. Those controls keep their designer text.
         Try
@@ -274,5 +274,38 @@ Partial Public Class Dai_Optionshift
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Accept: gives the employee set through SidEm the shift chosen in ComboBox1, from the Begin
+    ''' date to the End date, as one row of USER_OF_RUN, and closes. With no shift to choose,
+    ''' nothing is stored.
+    ''' </summary>
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Try
+            If ComboBox1.SelectedValue Is Nothing Then Exit Sub
+            ConnectDBsql(DBConn)
+            Dim sqlIns As String
+            sqlIns = "INSERT INTO USER_OF_RUN (USERID, NUM_OF_RUN_ID, STARTDATE, ENDDATE) VALUES (?, ?, ?, ?)"
+            Dim cmd As New OleDbCommand(sqlIns, DBConn)
+            cmd.Parameters.AddWithValue("@USERID", sValID)
+            cmd.Parameters.AddWithValue("@NUM_OF_RUN_ID", ComboBox1.SelectedValue)
+            cmd.Parameters.AddWithValue("@STARTDATE", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@ENDDATE", DateTimePicker2.Value.Date)
+            cmd.ExecuteNonQuery()
+            If DBConn.State = ConnectionState.Open Then
+                DBConn.Close()
+            End If
+            Me.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Cancel: closes without storing anything.
+    ''' </summary>
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Me.Close()
     End Sub
 End Class

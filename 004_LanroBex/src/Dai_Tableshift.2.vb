@@ -5,7 +5,7 @@ Partial Public Class Dai_Tableshift
     ''' Each of the four Try blocks below is independent, so a failure in one still lets the later
     ''' steps run. Labelling, loading, chart drawing and logging happen in that order.
     ''' </summary>
-    Private Sub Dai_Tableshift_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Dai_Tableshift_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' The log entry written at the end uses Me.Text. This title must be set first, so the
             ' log records the title in the current language. If this line fails, the log gets the

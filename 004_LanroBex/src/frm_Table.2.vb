@@ -522,4 +522,59 @@ Partial Public Class frm_Table
         End Try
     End Function
 
+    ''' <summary>
+    ''' Shows the plan named by My.Settings.NUMRUNID in the day grids when the screen opens.
+    ''' </summary>
+    Private Sub frm_Table_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SiftTablevalue(My.Settings.NUMRUNID)
+    End Sub
+
+    ''' <summary>
+    ''' Clears the seven days' overtime controls: the check boxes and the start and stop times.
+    ''' </summary>
+    Private Sub TextClear()
+        beforOTcheck1.CheckState = CheckState.Unchecked
+        beforTimeStart1.Text = ""
+        beforTimeStop1.Text = ""
+        afterOTcheck1.CheckState = CheckState.Unchecked
+        afterTimeStart1.Text = ""
+        afterTimeStop1.Text = ""
+        beforOTcheck2.CheckState = CheckState.Unchecked
+        beforTimeStart2.Text = ""
+        beforTimeStop2.Text = ""
+        afterOTcheck2.CheckState = CheckState.Unchecked
+        afterTimeStart2.Text = ""
+        afterTimeStop2.Text = ""
+        beforOTcheck3.CheckState = CheckState.Unchecked
+        beforTimeStart3.Text = ""
+        beforTimeStop3.Text = ""
+        afterOTcheck3.CheckState = CheckState.Unchecked
+        afterTimeStart3.Text = ""
+        afterTimeStop3.Text = ""
+        beforOTcheck4.CheckState = CheckState.Unchecked
+        beforTimeStart4.Text = ""
+        beforTimeStop4.Text = ""
+        afterOTcheck4.CheckState = CheckState.Unchecked
+        afterTimeStart4.Text = ""
+        afterTimeStop4.Text = ""
+        beforOTcheck5.CheckState = CheckState.Unchecked
+        beforTimeStart5.Text = ""
+        beforTimeStop5.Text = ""
+        afterOTcheck5.CheckState = CheckState.Unchecked
+        afterTimeStart5.Text = ""
+        afterTimeStop5.Text = ""
+        beforOTcheck6.CheckState = CheckState.Unchecked
+        beforTimeStart6.Text = ""
+        beforTimeStop6.Text = ""
+        afterOTcheck6.CheckState = CheckState.Unchecked
+        afterTimeStart6.Text = ""
+        afterTimeStop6.Text = ""
+        beforOTcheck7.CheckState = CheckState.Unchecked
+        beforTimeStart7.Text = ""
+        beforTimeStop7.Text = ""
+        afterOTcheck7.CheckState = CheckState.Unchecked
+        afterTimeStart7.Text = ""
+        afterTimeStop7.Text = ""
+    End Sub
+
 End Class
