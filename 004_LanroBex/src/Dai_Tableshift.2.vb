@@ -246,4 +246,196 @@ Partial Public Class Dai_Tableshift
 
     End Sub
 
+    ''' <summary>
+    ''' One control of one day's set: the name without its digit, and the day 1 (Monday) to 7
+    ''' (Sunday), the digit every set of controls on this form ends in.
+    ''' </summary>
+    Private Function DayCtl(ByVal sName As String, ByVal iDay As Integer) As Object
+        Return Me.Controls.Find(sName & iDay, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' Loads the saved week of the plan named by My.Settings.NUMRUNID: each NUM_RUN_DEIL row goes
+    ''' to its day's grid (SDAYS 1 to 6 for Monday to Saturday, 0 for Sunday), with that day's
+    ''' overtime settings.
+    ''' </summary>
+    Private Sub showValue()
+        Try
+            Call clsConn.ConnectDBsql(clsConn.DBConn)
+            Dim sqlTablevalue As String
+            sqlTablevalue = "SELECT STARTTIME, ENDTIME, SDAYS, CSTBOvertime, STBOvertime, STOBOvertime, BEase,"
+            sqlTablevalue &= " CSTAOvertime, STAOvertime, STOAOvertime, AEase FROM NUM_RUN_DEIL WHERE NUM_RUNID = ?"
+            Dim Oada As New OleDb.OleDbDataAdapter(sqlTablevalue, clsConn.DBConn)
+            Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(My.Settings.NUMRUNID))
+            Dim MyDataset As New DataSet
+            Oada.Fill(MyDataset, "Tdp")
+            If clsConn.DBConn.State = ConnectionState.Open Then
+                clsConn.DBConn.Close()
+            End If
+
+            For Each dr As DataRow In MyDataset.Tables(0).Rows
+                Dim iDay As Integer = CInt(dr("SDAYS"))
+                If iDay = 0 Then iDay = 7
+                DayCtl("T", iDay).Rows.Add(Format(dr("STARTTIME"), "HH:mm"), Format(dr("ENDTIME"), "HH:mm"))
+                DayCtl("beforOTcheck", iDay).Checked = (CInt(dr("CSTBOvertime")) = 1)
+                DayCtl("beforTimeStart", iDay).Value = CDate(dr("STBOvertime"))
+                DayCtl("beforTimeStop", iDay).Value = CDate(dr("STOBOvertime"))
+                DayCtl("beforMust", iDay).Checked = (CInt(dr("BEase")) <> 0)
+                DayCtl("beforNoMust", iDay).Checked = (CInt(dr("BEase")) = 0)
+                DayCtl("afterOTcheck", iDay).Checked = (CInt(dr("CSTAOvertime")) = 1)
+                DayCtl("afterTimeStart", iDay).Value = CDate(dr("STAOvertime"))
+                DayCtl("afterTimeStop", iDay).Value = CDate(dr("STOAOvertime"))
+                DayCtl("afterMust", iDay).Checked = (CInt(dr("AEase")) <> 0)
+                DayCtl("afterNoMust", iDay).Checked = (CInt(dr("AEase")) = 0)
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the shift types (SCHCLASS: a name and a start and end time) in CheckedListBox2; the
+    ''' checked ones are the periods the add buttons put into a day.
+    ''' </summary>
+    Private Sub SearchValCycle()
+        Try
+            Call clsConn.ConnectDBsql(clsConn.DBConn)
+            Dim Oada As New OleDb.OleDbDataAdapter("SELECT SCHCLASSID, SCHNAME, STARTTIME, ENDTIME FROM SCHCLASS", clsConn.DBConn)
+            Dim MyDataset As New DataSet
+            Oada.Fill(MyDataset, "Tsc")
+            If clsConn.DBConn.State = ConnectionState.Open Then
+                clsConn.DBConn.Close()
+            End If
+            CheckedListBox2.DataSource = MyDataset.Tables(0)
+            CheckedListBox2.DisplayMember = "SCHNAME"
+            CheckedListBox2.ValueMember = "SCHCLASSID"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows which plan the form edits: the NAME of plan vNumID in NUM_RUN, after the title.
+    ''' </summary>
+    Private Sub GanttChartvalue(ByVal vNumID As String)
+        Try
+            Call clsConn.ConnectDBsql(clsConn.DBConn)
+            Dim Oada As New OleDb.OleDbDataAdapter("SELECT NAME FROM NUM_RUN WHERE NUM_RUNID = ?", clsConn.DBConn)
+            Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(vNumID))
+            Dim MyDataset As New DataSet
+            Oada.Fill(MyDataset, "Trun")
+            If clsConn.DBConn.State = ConnectionState.Open Then
+                clsConn.DBConn.Close()
+            End If
+            If MyDataset.Tables(0).Rows.Count <> 0 Then
+                Me.Text = m117 & " : " & MyDataset.Tables(0).Rows(0).Item("NAME").ToString
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' "เพิ่มเวลา": adds the checked shift types' periods to the grid of the button's day.
+    ''' </summary>
+    Private Sub bTok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bTok1.Click, bTok2.Click, bTok3.Click, bTok4.Click, bTok5.Click, bTok6.Click, bTok7.Click
+        Dim tDay As DataGridView = DayCtl("T", CInt(Microsoft.VisualBasic.Right(sender.Name, 1)))
+        For Each drv As DataRowView In CheckedListBox2.CheckedItems
+            tDay.Rows.Add(Format(drv("STARTTIME"), "HH:mm"), Format(drv("ENDTIME"), "HH:mm"), drv("SCHCLASSID"))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' m218: takes the selected period back out of the grid of the button's day.
+    ''' </summary>
+    Private Sub bTcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bTcancel1.Click, bTcancel2.Click, bTcancel3.Click, bTcancel4.Click, bTcancel5.Click, bTcancel6.Click, bTcancel7.Click
+        Dim tDay As DataGridView = DayCtl("T", CInt(Microsoft.VisualBasic.Right(sender.Name, 1)))
+        If tDay.CurrentRow IsNot Nothing Then
+            tDay.Rows.Remove(tDay.CurrentRow)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Copies Monday's periods and overtime settings to Tuesday and each day after it up to
+    ''' iLastDay (5 for Friday, 7 for Sunday); those days' own entries are replaced.
+    ''' </summary>
+    Private Sub CopyMonday(ByVal iLastDay As Integer)
+        For iDay As Integer = 2 To iLastDay
+            Dim tDay As DataGridView = DayCtl("T", iDay)
+            tDay.Rows.Clear()
+            For Each r As DataGridViewRow In T1.Rows
+                tDay.Rows.Add(r.Cells(0).Value, r.Cells(1).Value, r.Cells(2).Value)
+            Next
+            For Each sName As String In New String() {"beforOTcheck", "beforMust", "beforNoMust", "afterOTcheck", "afterMust", "afterNoMust"}
+                DayCtl(sName, iDay).Checked = DayCtl(sName, 1).Checked
+            Next
+            For Each sName As String In New String() {"beforTimeStart", "beforTimeStop", "afterTimeStart", "afterTimeStop"}
+                DayCtl(sName, iDay).Value = DayCtl(sName, 1).Value
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' m231: Monday to Tuesday-Friday.
+    ''' </summary>
+    Private Sub btcoppymontofri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btcoppymontofri.Click
+        CopyMonday(5)
+    End Sub
+
+    ''' <summary>
+    ''' m232: Monday to Tuesday-Sunday.
+    ''' </summary>
+    Private Sub btcopymontosun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btcopymontosun.Click
+        CopyMonday(7)
+    End Sub
+
+    ''' <summary>
+    ''' m217: saves the week to NUM_RUN_DEIL for the plan named by My.Settings.NUMRUNID, one row
+    ''' per period, each carrying its day's overtime settings, in place of the rows saved before;
+    ''' then closes.
+    ''' </summary>
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Try
+            Call clsConn.ConnectDBsql(clsConn.DBConn)
+            Dim cmd As New OleDb.OleDbCommand("DELETE FROM NUM_RUN_DEIL WHERE NUM_RUNID = ?", clsConn.DBConn)
+            cmd.Parameters.AddWithValue("@NUM_RUNID", CInt(My.Settings.NUMRUNID))
+            cmd.ExecuteNonQuery()
+            Dim sqlIns As String
+            sqlIns = "INSERT INTO NUM_RUN_DEIL (NUM_RUNID, STARTTIME, ENDTIME, SDAYS, CSTBOvertime, STBOvertime, STOBOvertime, BEase,"
+            sqlIns &= " CSTAOvertime, STAOvertime, STOAOvertime, AEase) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            For iDay As Integer = 1 To 7
+                Dim tDay As DataGridView = DayCtl("T", iDay)
+                For iRow As Integer = 0 To tDay.Rows.Count - 1
+                    cmd = New OleDb.OleDbCommand(sqlIns, clsConn.DBConn)
+                    cmd.Parameters.AddWithValue("@NUM_RUNID", CInt(My.Settings.NUMRUNID))
+                    cmd.Parameters.AddWithValue("@STARTTIME", CDate(tDay.Item(0, iRow).Value))
+                    cmd.Parameters.AddWithValue("@ENDTIME", CDate(tDay.Item(1, iRow).Value))
+                    cmd.Parameters.AddWithValue("@SDAYS", iDay Mod 7)
+                    cmd.Parameters.AddWithValue("@CSTBOvertime", IIf(DayCtl("beforOTcheck", iDay).Checked, 1, 0))
+                    cmd.Parameters.AddWithValue("@STBOvertime", DayCtl("beforTimeStart", iDay).Value)
+                    cmd.Parameters.AddWithValue("@STOBOvertime", DayCtl("beforTimeStop", iDay).Value)
+                    cmd.Parameters.AddWithValue("@BEase", IIf(DayCtl("beforMust", iDay).Checked, 1, 0))
+                    cmd.Parameters.AddWithValue("@CSTAOvertime", IIf(DayCtl("afterOTcheck", iDay).Checked, 1, 0))
+                    cmd.Parameters.AddWithValue("@STAOvertime", DayCtl("afterTimeStart", iDay).Value)
+                    cmd.Parameters.AddWithValue("@STOAOvertime", DayCtl("afterTimeStop", iDay).Value)
+                    cmd.Parameters.AddWithValue("@AEase", IIf(DayCtl("afterMust", iDay).Checked, 1, 0))
+                    cmd.ExecuteNonQuery()
+                Next
+            Next
+            If clsConn.DBConn.State = ConnectionState.Open Then
+                clsConn.DBConn.Close()
+            End If
+            Me.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' m218: closes without saving.
+    ''' </summary>
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Me.Close()
+    End Sub
+
 End Class

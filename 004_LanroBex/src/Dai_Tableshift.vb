@@ -68,6 +68,8 @@ Partial Public Class Dai_Tableshift
     Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
 
+    Dim IDshval As String
+
     ''' <summary>
     ''' The property is write-only, so other screens can pass the shift identifier in but can never
     ''' read it back through this form. No setter here checks its input, so Nothing or an empty

@@ -22,6 +22,9 @@ Partial Class MDIParentmain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTable = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTableshift = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOptionshift = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -35,7 +38,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -45,6 +48,24 @@ Partial Class MDIParentmain
         Me.mnuHome.Name = "mnuHome"
         Me.mnuHome.Size = New System.Drawing.Size(180, 22)
         Me.mnuHome.Text = "Home"
+        '
+        'mnuTable
+        '
+        Me.mnuTable.Name = "mnuTable"
+        Me.mnuTable.Size = New System.Drawing.Size(180, 22)
+        Me.mnuTable.Text = "ตั้งกะการทำงาน"
+        '
+        'mnuTableshift
+        '
+        Me.mnuTableshift.Name = "mnuTableshift"
+        Me.mnuTableshift.Size = New System.Drawing.Size(180, 22)
+        Me.mnuTableshift.Text = "เพิ่มระยะเวลาเวรการทำงาน"
+        '
+        'mnuOptionshift
+        '
+        Me.mnuOptionshift.Name = "mnuOptionshift"
+        Me.mnuOptionshift.Size = New System.Drawing.Size(180, 22)
+        Me.mnuOptionshift.Text = "Schedule of shift work"
         '
         'MDIParentmain
         '
@@ -66,5 +87,8 @@ Partial Class MDIParentmain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTableshift As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptionshift As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -12,4 +12,16 @@ Public Class MDIParentmain
         OpenChild(New frm_home)
     End Sub
 
+    Private Sub mnuTable_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTable.Click
+        OpenChild(New frm_Table)
+    End Sub
+
+    Private Sub mnuTableshift_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTableshift.Click
+        OpenChild(New Dai_Tableshift)
+    End Sub
+
+    Private Sub mnuOptionshift_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOptionshift.Click
+        OpenChild(New Dai_Optionshift)
+    End Sub
+
 End Class
