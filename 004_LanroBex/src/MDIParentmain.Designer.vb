@@ -22,6 +22,7 @@ Partial Class MDIParentmain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTable = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTableshift = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOptionshift = New System.Windows.Forms.ToolStripMenuItem()
@@ -38,7 +39,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -48,6 +49,12 @@ Partial Class MDIParentmain
         Me.mnuHome.Name = "mnuHome"
         Me.mnuHome.Size = New System.Drawing.Size(180, 22)
         Me.mnuHome.Text = "Home"
+        '
+        'mnuAddtime
+        '
+        Me.mnuAddtime.Name = "mnuAddtime"
+        Me.mnuAddtime.Size = New System.Drawing.Size(180, 22)
+        Me.mnuAddtime.Text = "ลืมลงเวลา เข้า/ออก"
         '
         'mnuTable
         '
@@ -87,6 +94,7 @@ Partial Class MDIParentmain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTable As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTableshift As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOptionshift As System.Windows.Forms.ToolStripMenuItem
