@@ -255,28 +255,33 @@ Partial Public Class Dai_Tableshift
     End Function
 
     ''' <summary>
-    ''' Loads the saved week of the plan named by My.Settings.NUMRUNID: each NUM_RUN_DEIL row goes
-    ''' to its day's grid (SDAYS 1 to 6 for Monday to Saturday, 0 for Sunday), with that day's
-    ''' overtime settings.
+    ''' The saved week of plan vNumID: its NUM_RUN_DEIL rows, one per period, each with its day
+    ''' (SDAYS 1 to 6 for Monday to Saturday, 0 for Sunday) and that day's overtime settings.
+    ''' </summary>
+    Private Function PlanRows(ByVal vNumID As String) As DataRowCollection
+        Call clsConn.ConnectDBsql(clsConn.DBConn)
+        Dim sqlTablevalue As String
+        sqlTablevalue = "SELECT STARTTIME, ENDTIME, SDAYS, CSTBOvertime, STBOvertime, STOBOvertime, BEase,"
+        sqlTablevalue &= " CSTAOvertime, STAOvertime, STOAOvertime, AEase FROM NUM_RUN_DEIL WHERE NUM_RUNID = ?"
+        Dim Oada As New OleDb.OleDbDataAdapter(sqlTablevalue, clsConn.DBConn)
+        Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(vNumID))
+        Dim MyDataset As New DataSet
+        Oada.Fill(MyDataset, "Tdp")
+        If clsConn.DBConn.State = ConnectionState.Open Then
+            clsConn.DBConn.Close()
+        End If
+        Return MyDataset.Tables(0).Rows
+    End Function
+
+    ''' <summary>
+    ''' Shows the saved overtime settings of the plan named by My.Settings.NUMRUNID in each day's
+    ''' overtime controls.
     ''' </summary>
     Private Sub showValue()
         Try
-            Call clsConn.ConnectDBsql(clsConn.DBConn)
-            Dim sqlTablevalue As String
-            sqlTablevalue = "SELECT STARTTIME, ENDTIME, SDAYS, CSTBOvertime, STBOvertime, STOBOvertime, BEase,"
-            sqlTablevalue &= " CSTAOvertime, STAOvertime, STOAOvertime, AEase FROM NUM_RUN_DEIL WHERE NUM_RUNID = ?"
-            Dim Oada As New OleDb.OleDbDataAdapter(sqlTablevalue, clsConn.DBConn)
-            Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(My.Settings.NUMRUNID))
-            Dim MyDataset As New DataSet
-            Oada.Fill(MyDataset, "Tdp")
-            If clsConn.DBConn.State = ConnectionState.Open Then
-                clsConn.DBConn.Close()
-            End If
-
-            For Each dr As DataRow In MyDataset.Tables(0).Rows
+            For Each dr As DataRow In PlanRows(My.Settings.NUMRUNID)
                 Dim iDay As Integer = CInt(dr("SDAYS"))
                 If iDay = 0 Then iDay = 7
-                DayCtl("T", iDay).Rows.Add(Format(dr("STARTTIME"), "HH:mm"), Format(dr("ENDTIME"), "HH:mm"))
                 DayCtl("beforOTcheck", iDay).Checked = (CInt(dr("CSTBOvertime")) = 1)
                 DayCtl("beforTimeStart", iDay).Value = CDate(dr("STBOvertime"))
                 DayCtl("beforTimeStop", iDay).Value = CDate(dr("STOBOvertime"))
@@ -315,21 +320,16 @@ Partial Public Class Dai_Tableshift
     End Sub
 
     ''' <summary>
-    ''' Shows which plan the form edits: the NAME of plan vNumID in NUM_RUN, after the title.
+    ''' Draws the week of plan vNumID: each saved period goes to its day's grid, T1 (Monday) to
+    ''' T7 (Sunday).
     ''' </summary>
     Private Sub GanttChartvalue(ByVal vNumID As String)
         Try
-            Call clsConn.ConnectDBsql(clsConn.DBConn)
-            Dim Oada As New OleDb.OleDbDataAdapter("SELECT NAME FROM NUM_RUN WHERE NUM_RUNID = ?", clsConn.DBConn)
-            Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(vNumID))
-            Dim MyDataset As New DataSet
-            Oada.Fill(MyDataset, "Trun")
-            If clsConn.DBConn.State = ConnectionState.Open Then
-                clsConn.DBConn.Close()
-            End If
-            If MyDataset.Tables(0).Rows.Count <> 0 Then
-                Me.Text = m117 & " : " & MyDataset.Tables(0).Rows(0).Item("NAME").ToString
-            End If
+            For Each dr As DataRow In PlanRows(vNumID)
+                Dim iDay As Integer = CInt(dr("SDAYS"))
+                If iDay = 0 Then iDay = 7
+                DayCtl("T", iDay).Rows.Add(Format(dr("STARTTIME"), "HH:mm"), Format(dr("ENDTIME"), "HH:mm"))
+            Next
         Catch ex As Exception
 
         End Try
