@@ -23,6 +23,7 @@ Partial Class MDIParentmain
         Me.mnuScreens = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTable = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTableshift = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOptionshift = New System.Windows.Forms.ToolStripMenuItem()
@@ -39,7 +40,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -55,6 +56,12 @@ Partial Class MDIParentmain
         Me.mnuAddtime.Name = "mnuAddtime"
         Me.mnuAddtime.Size = New System.Drawing.Size(180, 22)
         Me.mnuAddtime.Text = "ลืมลงเวลา เข้า/ออก"
+        '
+        'mnuExportText
+        '
+        Me.mnuExportText.Name = "mnuExportText"
+        Me.mnuExportText.Size = New System.Drawing.Size(180, 22)
+        Me.mnuExportText.Text = "Export Text"
         '
         'mnuTable
         '
@@ -95,6 +102,7 @@ Partial Class MDIParentmain
     Friend WithEvents mnuScreens As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTable As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTableshift As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOptionshift As System.Windows.Forms.ToolStripMenuItem

@@ -16,6 +16,10 @@ Public Class MDIParentmain
         OpenChild(New Dai_addtime)
     End Sub
 
+    Private Sub mnuExportText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExportText.Click
+        OpenChild(New frm_ExportText)
+    End Sub
+
     Private Sub mnuTable_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTable.Click
         OpenChild(New frm_Table)
     End Sub
