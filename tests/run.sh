@@ -4,7 +4,7 @@
 set -u
 cd "$(dirname "$0")/.."
 dotnet build LanroBex.sln -nologo -v q || exit 1
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 total=0; failed=0; rc=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   out=$(MONO_IOMAP=all xvfb-run -a mono "$runner" "$dll" -noshadow -parallel none 2>&1)
