@@ -24,6 +24,9 @@ Partial Class MDIParentmain
         Me.mnuHome = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuAddtime = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExportText = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTable = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTableshift = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOptionshift = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuMachine = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -38,7 +41,7 @@ Partial Class MDIParentmain
         '
         'mnuScreens
         '
-        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText, Me.mnuMachine})
+        Me.mnuScreens.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHome, Me.mnuAddtime, Me.mnuExportText, Me.mnuTable, Me.mnuTableshift, Me.mnuOptionshift, Me.mnuMachine})
         Me.mnuScreens.Name = "mnuScreens"
         Me.mnuScreens.Size = New System.Drawing.Size(60, 20)
         Me.mnuScreens.Text = "หน้าจอ"
@@ -61,6 +64,23 @@ Partial Class MDIParentmain
         Me.mnuExportText.Size = New System.Drawing.Size(180, 22)
         Me.mnuExportText.Text = "Export Text"
         '
+        'mnuTable
+        '
+        Me.mnuTable.Name = "mnuTable"
+        Me.mnuTable.Size = New System.Drawing.Size(180, 22)
+        Me.mnuTable.Text = "ตั้งกะการทำงาน"
+        '
+        'mnuTableshift
+        '
+        Me.mnuTableshift.Name = "mnuTableshift"
+        Me.mnuTableshift.Size = New System.Drawing.Size(180, 22)
+        Me.mnuTableshift.Text = "เพิ่มระยะเวลาเวรการทำงาน"
+        '
+        'mnuOptionshift
+        '
+        Me.mnuOptionshift.Name = "mnuOptionshift"
+        Me.mnuOptionshift.Size = New System.Drawing.Size(180, 22)
+        Me.mnuOptionshift.Text = "Schedule of shift work"
         'mnuMachine
         '
         Me.mnuMachine.Name = "mnuMachine"
@@ -89,6 +109,9 @@ Partial Class MDIParentmain
     Friend WithEvents mnuHome As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAddtime As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExportText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTable As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTableshift As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOptionshift As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuMachine As System.Windows.Forms.ToolStripMenuItem
 
 End Class
