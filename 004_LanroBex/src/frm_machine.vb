@@ -349,5 +349,51 @@ Partial Public Class frm_machine
         CallTimeMachine()
         CloseMachine()
     End Sub
+
+    ''' <summary>
+    ''' Connects to the selected clock, lists its users in DataGridView1 and opens the download dialog
+    ''' for it: Dai_downloadZk for a ZKTIME RBX clock, which Dai_downloadG8 does not serve, and
+    ''' Dai_downloadG8 for the other types.
+    ''' </summary>
+    Private Sub btGetmachine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btGetmachine.Click
+        If Not MachineSelected() Then Return
+        If Not OpenMachine() Then Return
+        CallUserOnMachine()
+        CloseMachine()
+        If CInt(mMachine("MachineType")) = 5 Then
+            Dim d As New Dai_downloadZk
+            d.zkIP = mMachine("IP").ToString
+            d.zkPort = mMachine("Port").ToString
+            d.zkMacNum = mMachine("MachineNumber").ToString
+            d.zkIDSub = mMachine("IDSub").ToString
+            d.ShowDialog(Me)
+        Else
+            Dim d As New Dai_downloadG8
+            d.G8IP = mMachine("IP").ToString
+            d.G8Port = mMachine("Port").ToString
+            d.G8MacNum = mMachine("MachineNumber").ToString
+            d.G8IDSub = mMachine("IDSub").ToString
+            d.G8MType = mMachine("MachineType").ToString
+            d.ShowDialog(Me)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads an attendance file from the selected clock's USB drive into the attendance records, as
+    ''' the download dialogs write them (Zkmodule). A line holds, tab-separated: the user's number,
+    ''' the date and time, the machine, in/out mode, verify mode and work code.
+    ''' </summary>
+    Private Sub btUSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUSB.Click, btfUSB.Click
+        If Not MachineSelected() Then Return
+        If OpenFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Return
+        Dim callzk As New Zkmodule
+        Dim count As Integer
+        For Each sLine As String In IO.File.ReadAllLines(OpenFileDialog1.FileName)
+            If sLine.Trim = "" Then Continue For
+            Dim fields() As String = sLine.Trim.Split(CChar(vbTab))
+            If callzk.INserUserINFO(fields(0).Trim, fields(4), mMachine("MachineNumber").ToString, CDate(fields(1)), fields(3), "") Then count += 1
+        Next
+        ListBox1.Items.Add(btUSB.Text & " : " & count)
+    End Sub
 #End Region
 End Class

@@ -18,7 +18,7 @@ Public Class MachineTests
 
     ''' <summary>
     ''' Runs click while answering the modal dialog it opens: fill gets the dialog (the InputBox's
-    ''' form, say), then its accept button is clicked.
+    ''' form, say), then its accept button is clicked, or it is closed when it has none.
     ''' </summary>
     Private Shared Sub Answer(ByVal click As Action, ByVal fill As Action(Of Form))
         Dim idle As EventHandler =
@@ -26,7 +26,7 @@ Public Class MachineTests
                 Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
                 If d Is Nothing Then Return
                 fill(d)
-                CType(d.AcceptButton, Button).PerformClick()
+                If d.AcceptButton Is Nothing Then d.Close() Else CType(d.AcceptButton, Button).PerformClick()
             End Sub
         AddHandler Application.Idle, idle
         Try
@@ -95,6 +95,48 @@ Public Class MachineTests
             f.bttime.PerformClick()
             Assert.Equal(Format(Now, "dd/MM/yyyy"), f.txtdatem.Text)
         End Using
+    End Sub
+
+    <Theory>
+    <InlineData(1, "Dai_downloadG8")>
+    <InlineData(2, "Dai_downloadG8")>
+    <InlineData(3, "Dai_downloadG8")>
+    <InlineData(4, "Dai_downloadG8")>
+    <InlineData(5, "Dai_downloadZk")>
+    Public Sub ConnectingListsTheClocksUsersAndOpensItsDownloadDialogAndAUserIsDeleted(ByVal machineType As Integer, ByVal dialog As String)
+        Using f = OpenScreen(machineType)
+            Try
+                SelectFirstMachine(f)
+                Dim opened As String = Nothing
+                Answer(AddressOf f.btGetmachine.PerformClick, Sub(d) opened = d.Name)
+                Assert.Equal(dialog, opened)
+                Dim listed = Function() f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray()
+                Assert.Equal({"1 Somchai Dee", "2 Malee Sukjai", "3 Anan Wong"}, listed())
+                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(2).Cells(0)
+                f.TabControl3.SelectedTab = f.TabPage9
+                f.btEnroll.PerformClick()
+                Assert.Equal({"1 Somchai Dee", "2 Malee Sukjai"}, listed())
+                Assert.Null(LanroBex.Stubs.Terminal.UserName(3))
+            Finally
+                LanroBex.Stubs.Terminal.Reset()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnAttendanceFileIsImportedFromUsb()
+        ' In a folder of its own: Mono's file dialog can hang over a folder of many files.
+        Dim file As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName, "1_attlog.dat")
+        IO.File.WriteAllLines(file, {"        1" & vbTab & "2024-03-05 08:01:00" & vbTab & "1" & vbTab & "0" & vbTab & "1" & vbTab & "0",
+                                     "       42" & vbTab & "2024-03-05 17:30:00" & vbTab & "1" & vbTab & "1" & vbTab & "1" & vbTab & "0", ""})
+        Sql("DELETE FROM CHECKINOUT WHERE CHECKTIME >= '2024-03-05' AND CHECKTIME < '2024-03-06'")
+        Using f = OpenScreen(1)
+            SelectFirstMachine(f)
+            f.OpenFileDialog1.FileName = file
+            Answer(AddressOf f.btfUSB.PerformClick, Sub(d)
+                                                    End Sub)
+        End Using
+        Assert.Equal({"1 0 1 1", "42 1 1 1"}, Sql("SELECT Badgenumber, CHECKTYPE, VERIFYCODE, SENSORID FROM CHECKINOUT WHERE CHECKTIME >= '2024-03-05' AND CHECKTIME < '2024-03-06' ORDER BY CHECKTIME").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)).ToArray())
     End Sub
 
     <Fact>
