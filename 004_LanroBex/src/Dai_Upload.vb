@@ -68,6 +68,17 @@ Partial Public Class Dai_Upload
     Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MGen As System.Windows.Forms.DataGridViewTextBoxColumn
 
+    ' The clock the dialog sends to, set by the caller through the G8... properties below.
+    Dim G8Nameval As String
+    Dim G8IPval As String
+    Dim G8Portval As Integer
+    Dim G8MacNumval As Integer
+    Dim G8IDsubval As String
+    Dim G8Mtypeval As Integer
+    Dim G8Conval As Integer
+    Dim G8Pwval As Integer
+    Dim G8MGen As String
+
     Public WriteOnly Property G8Name As String
         Set(value As String)
             G8Nameval = value
@@ -133,11 +144,11 @@ Partial Public Class Dai_Upload
 
     ' event form closing
 
-    Private Sub Dai_Upload_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Dai_Upload_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
     End Sub
-    Private Sub Dai_Upload_Load(sender As Object, e As EventArgs)
+    Private Sub Dai_Upload_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' This call has no Try around it, so an exception here ends the whole Load handler before
         ' any text, terminal list or employee list is filled in.
         SB100BPCU1.DotNET()
@@ -293,5 +304,151 @@ Partial Public Class Dai_Upload
         End Try
 
     End Sub
+
+    ' the time clocks of the database, for the list in DataGridView2
+    Private Sub MachineAll()
+        Dim Conn As New OleDbConnection(clsConn.strCon)
+        Dim ds As New DataSet
+        Dim cmdRe As New OleDbDataAdapter("SELECT MachineName, IP, Port, MachineNumber, IDSub, MachineType, ConnectType, Generation FROM MACHINES", Conn)
+        cmdRe.Fill(ds, "MACHINES")
+        DataGridView2.Rows.Clear()
+        For Each dr As DataRow In ds.Tables(0).Rows
+            DataGridView2.Rows.Add(dr.ItemArray)
+        Next
+    End Sub
+
+    ' the clock the dialog sends to
+    Private Sub callvalIP()
+        txtname.Text = G8Nameval
+        txtip.Text = G8IPval
+        txtport.Text = G8Portval
+        txtnum.Text = G8MacNumval
+    End Sub
+
+    ' The employees of the database, ticked, with their department, their number of fingerprint
+    ' templates and their privilege; only those whose number or name holds the text of
+    ' ToolStripTextBox1 (all of them while it is empty).
+    Private Sub CallEmployee()
+        Dim Conn As New OleDbConnection(clsConn.strCon)
+        Dim ds As New DataSet
+        Dim strSql As String = "SELECT USERINFO.Badgenumber, USERINFO.Name, DEPARTMENTS.DEPTNAME, " & _
+            "(SELECT COUNT(*) FROM TEMPLATE WHERE TEMPLATE.Badgenumber = USERINFO.Badgenumber) AS FINGERS, " & _
+            "USERINFO.USERID, USERINFO.DEFAULTDEPTID, USERINFO.privilege " & _
+            "FROM USERINFO LEFT JOIN DEPARTMENTS ON USERINFO.DEFAULTDEPTID = DEPARTMENTS.DEPTID " & _
+            "WHERE USERINFO.Badgenumber LIKE ? OR USERINFO.Name LIKE ? ORDER BY USERINFO.USERID"
+        Dim cmdRe As New OleDbDataAdapter(strSql, Conn)
+        cmdRe.SelectCommand.Parameters.AddWithValue("@Badgenumber", "%" & ToolStripTextBox1.Text & "%")
+        cmdRe.SelectCommand.Parameters.AddWithValue("@Name", "%" & ToolStripTextBox1.Text & "%")
+        cmdRe.Fill(ds, "USERINFO")
+        DataGridView1.Rows.Clear()
+        For Each dr As DataRow In ds.Tables(0).Rows
+            _ViewRealtime(True, dr(0).ToString, dr(1).ToString, dr(2).ToString, dr(3).ToString, dr(4).ToString, dr(5).ToString, dr(6).ToString, DataGridView1)
+        Next
+    End Sub
+
+    Private Sub btselects_Click(sender As System.Object, e As System.EventArgs) Handles btselects.Click
+        Try
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1 Step 1
+                DataGridView1.Rows(i).Cells(0).Value = True
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btcancel_Click(sender As System.Object, e As System.EventArgs) Handles btcancel.Click
+        Try
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1 Step 1
+                DataGridView1.Rows(i).Cells(0).Value = False
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' find the employees
+    Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton1.Click
+        Try
+            CallEmployee()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' all the employees again
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        ToolStripTextBox1.Text = ""
+        Try
+            CallEmployee()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    ' Sends the ticked employees (every one with "All") to the clock: their names, fingerprint
+    ' templates and privilege as the check boxes ask, reporting each in ListBox1.
+    Private Sub btdownload_Click(sender As System.Object, e As System.EventArgs) Handles btdownload.Click
+        SetPanelvisible(True, Panel2)
+        SetDatagridviewEnable(False, DataGridView1)
+        Application.DoEvents()
+        ListBox1.Items.Add(txtStateConnectTH & G8IPval)
+        If SB100BPCU1.ConnectTcpip(G8MacNumval, G8IPval, G8Portval, G8Pwval) = False Then
+            ListBox1.Items.Add(txtCheckConnect)
+        Else
+            ListBox1.Items.Add(txtOKConnectTH)
+            SB100BPCU1.EnableDevice(G8MacNumval, 0)
+            For Each row As DataGridViewRow In DataGridView1.Rows
+                If RadioButton3.Checked OrElse row.Cells(0).Value = True Then
+                    Try
+                        SendEmployee(row)
+                    Catch ex As Exception
+                    End Try
+                End If
+            Next
+            SB100BPCU1.EnableDevice(G8MacNumval, 1)
+            SB100BPCU1.Disconnect(G8MacNumval)
+            ListBox1.Items.Add("--ส่งข้อมูลเรียบร้อย---")
+        End If
+        ListBox1.SelectedIndex = ListBox1.Items.Count - 1
+        SetDatagridviewEnable(True, DataGridView1)
+        SetPanelvisible(False, Panel2)
+    End Sub
+
+    ' One employee of DataGridView1 to the clock. Templates go as one number per byte.
+    Private Sub SendEmployee(ByVal row As DataGridViewRow)
+        Dim sEnrollNumber As Integer = CInt(row.Cells(1).Value)
+        Dim iPrivilege As Integer = 0
+        If CheckBox1.Checked = True Then iPrivilege = Val(row.Cells(7).Value)
+        ListBox1.Items.Add(txtCodeTH & sEnrollNumber & txtNameTh & row.Cells(2).Value)
+        If CheckBox3.Checked = True Then
+            Dim Conn As New OleDbConnection(clsConn.strCon)
+            Dim ds As New DataSet
+            Dim cmdRe As New OleDbDataAdapter("SELECT FINGERID, TEMPLATE FROM TEMPLATE WHERE Badgenumber = ?", Conn)
+            cmdRe.SelectCommand.Parameters.AddWithValue("@Badgenumber", row.Cells(1).Value)
+            cmdRe.Fill(ds, "TEMPLATE")
+            For Each dr As DataRow In ds.Tables(0).Rows
+                Dim bytes As Byte() = dr("TEMPLATE")
+                Dim numbers(bytes.Length - 1) As Integer
+                For i As Integer = 0 To bytes.Length - 1
+                    numbers(i) = bytes(i)
+                Next
+                Dim glngEnrollData As Object = numbers
+                If SB100BPCU1.SetEnrollData(G8MacNumval, sEnrollNumber, G8MacNumval, dr("FINGERID"), iPrivilege, glngEnrollData, 0) = True Then
+                    ListBox1.Items.Add(txtCodeTH & sEnrollNumber & txtFingerIndexTH & dr("FINGERID"))
+                End If
+            Next
+        End If
+        If CheckBox2.Checked = True Then
+            Dim objName As Object = row.Cells(2).Value.ToString
+            SB100BPCU1.SetUserName(0, G8MacNumval, sEnrollNumber, G8MacNumval, objName)
+        End If
+    End Sub
+
+    Delegate Sub _SetGridCallback(ByVal b As Boolean, ByVal text1 As String, ByVal text2 As String,
+                                  ByVal text3 As String, ByVal text4 As String,
+                                  ByVal text5 As String, ByVal text6 As String, ByVal text7 As String, ByVal obj1 As DataGridView)
+    Delegate Sub Panelvisible(ByVal text As Boolean, ByVal obj As Panel)
+    Delegate Sub TreeviewEnable(ByVal text As Boolean, ByVal obj As TreeView)
+    Delegate Sub _GridViewEnable(ByVal text As Boolean, ByVal obj As DataGridView)
 
 End Class

@@ -129,3 +129,16 @@ int term_log(int i, int *enroll, int *verify, int *inout, int *year, int *month,
     *year = g->year; *month = g->month; *day = g->day; *hour = g->hour; *minute = g->minute;
     return 1;
 }
+
+/* Keeps a user the program uploads, adding one for a new enrolment number; a negative privilege
+   or a NULL name leaves that part as it was. */
+int term_set_user(int enroll, int privilege, const char *name)
+{
+    int i = 0;
+    while (i < term_user_count() && users[i].enroll != enroll) i++;
+    if (i == MAXREC) return 0;
+    if (i == nusers) { users[i].enroll = enroll; users[i].privilege = 0; users[i].enabled = 1; users[i].name = ""; nusers++; }
+    if (privilege >= 0) users[i].privilege = privilege;
+    if (name) users[i].name = strdup(name);
+    return 1;
+}

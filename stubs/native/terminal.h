@@ -11,3 +11,4 @@ const char *term_template(int enroll, int finger);
 int term_set_template(int enroll, int finger, const char *data);
 int term_log_count(void);
 int term_log(int i, int *enroll, int *verify, int *inout, int *year, int *month, int *day, int *hour, int *minute);
+int term_set_user(int enroll, int privilege, const char *name);
