@@ -8,26 +8,25 @@ namespace AxSBXPCLib
 {
     public partial class AxSBXPC
     {
-        bool connected;
+        // machineConnected, ConnectTcpip and Disconnect are also written, the same, in the machines
+        // screen's AxSBXPC.Machine.cs: where both files are in the build, one copy stays.
+        bool machineConnected;
 
         /// <summary>Adds or changes a user; a negative privilege or a null name keeps that part.</summary>
         [DllImport("LanroTerminal", EntryPoint = "term_set_user")]
         static extern bool SetUser(int enroll, int privilege, string name);
 
-        public virtual bool ConnectTcpip(int dwMachineNumber, ref string lpszIPAddress, int dwPortNumber, int dwPassWord)
-        {
-            connected = Terminal.Connect(lpszIPAddress);
-            return connected;
-        }
+        public virtual bool ConnectTcpip(int dwMachineNumber, string lpszIPAddress, int dwPortNumber, int dwPassWord)
+            => machineConnected = Terminal.Connect(lpszIPAddress);
 
-        public virtual void Disconnect(int dwMachineNumber) => connected = false;
+        public virtual void Disconnect() => machineConnected = false;
 
-        public virtual bool EnableDevice(int dwMachineNumber, int bFlag) => connected;
+        public virtual bool EnableDevice(int dwMachineNumber, int bFlag) => machineConnected;
 
         /// <summary>Templates travel as one number per byte, as the SB100BPC stand-in's do.</summary>
         public virtual bool SetEnrollData(int dwMachineNumber, int dwEnrollNumber, int dwEMachineNumber, int dwBackupNumber, int dwMachinePrivilege, ref object dwEnrollData, int dwPassWord)
         {
-            if (!connected || !(dwEnrollData is int[] numbers)) return false;
+            if (!machineConnected || !(dwEnrollData is int[] numbers)) return false;
             var data = new char[numbers.Length];
             for (int i = 0; i < numbers.Length; i++) data[i] = (char)numbers[i];
             return SetUser(dwEnrollNumber, dwMachinePrivilege, null)
@@ -36,7 +35,7 @@ namespace AxSBXPCLib
 
         public virtual bool SetUserName(int DeviceKind, int dwMachineNumber, int dwEnrollNumber, int dwEMachineNumber, ref object ObjName)
         {
-            return connected && ObjName is string name && SetUser(dwEnrollNumber, -1, name);
+            return machineConnected && ObjName is string name && SetUser(dwEnrollNumber, -1, name);
         }
     }
 }

@@ -344,7 +344,7 @@ Partial Class Dai_Upload
         '
         'Column14
         '
-        Me.Column14.HeaderText = "การเชื่อมต่อ"
+        Me.Column14.HeaderText = "กลุ่ม"
         Me.Column14.Name = "Column14"
         Me.Column14.Width = 50
         '
@@ -352,7 +352,7 @@ Partial Class Dai_Upload
         '
         Me.MGen.HeaderText = "รุ่น"
         Me.MGen.Name = "MGen"
-        Me.MGen.Width = 50
+        Me.MGen.Visible = False
         '
         'GroupBox1
         '

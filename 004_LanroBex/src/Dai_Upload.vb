@@ -309,7 +309,8 @@ Partial Public Class Dai_Upload
     Private Sub MachineAll()
         Dim Conn As New OleDbConnection(clsConn.strCon)
         Dim ds As New DataSet
-        Dim cmdRe As New OleDbDataAdapter("SELECT MachineName, IP, Port, MachineNumber, IDSub, MachineType, ConnectType, Generation FROM MACHINES", Conn)
+        Dim cmdRe As New OleDbDataAdapter("SELECT MACHINES.MachineAlias, MACHINES.IP, MACHINES.Port, MACHINES.MachineNumber, MACHINES.IDSub, MACHINES.MachineType, MACHINEGROUP.GROUPNAME " & _
+            "FROM MACHINES LEFT JOIN MACHINEGROUP ON MACHINES.GROUPID = MACHINEGROUP.GROUPID", Conn)
         cmdRe.Fill(ds, "MACHINES")
         DataGridView2.Rows.Clear()
         For Each dr As DataRow In ds.Tables(0).Rows
@@ -406,7 +407,7 @@ Partial Public Class Dai_Upload
                 End If
             Next
             SB100BPCU1.EnableDevice(G8MacNumval, 1)
-            SB100BPCU1.Disconnect(G8MacNumval)
+            SB100BPCU1.Disconnect()
             ListBox1.Items.Add("--ส่งข้อมูลเรียบร้อย---")
         End If
         ListBox1.SelectedIndex = ListBox1.Items.Count - 1
