@@ -19,7 +19,7 @@ Public Class UploadTests
     <Fact>
     Public Sub SendingTwoEmployeesPutsThemWithTheirNamesAndTemplatesOnTheClock()
         Sql("INSERT INTO USERINFO (Badgenumber, Name, privilege) VALUES ('711', 'Up One', 1), ('712', 'Up Two', 0), ('713', 'Up Three', 0)")
-        Sql("INSERT INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('711', 0, ?), ('711', 3, ?), ('712', 0, ?)",
+        Sql("INSERT OR REPLACE INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('711', 0, ?), ('711', 3, ?), ('712', 0, ?)",
             Text.Encoding.ASCII.GetBytes("T711F0"), Text.Encoding.ASCII.GetBytes("T711F3"), Text.Encoding.ASCII.GetBytes("T712F0"))
         Using d = OpenUpload("127.0.0.1")
             Tick(d, "711", "712")
@@ -32,7 +32,7 @@ Public Class UploadTests
     <Fact>
     Public Sub AClockThatDoesNotAnswerIsLeftAsItWasAndTheListSaysSo()
         Sql("INSERT INTO USERINFO (Badgenumber, Name) VALUES ('721', 'Not Sent')")
-        Sql("INSERT INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('721', 0, ?)", Text.Encoding.ASCII.GetBytes("T721F0"))
+        Sql("INSERT OR REPLACE INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('721', 0, ?)", Text.Encoding.ASCII.GetBytes("T721F0"))
         Using d = OpenUpload("127.0.0.2")
             Tick(d, "721")
             d.btdownload.PerformClick()
