@@ -142,3 +142,17 @@ int term_set_user(int enroll, int privilege, const char *name)
     if (name) users[i].name = strdup(name);
     return 1;
 }
+
+/* Takes the user off the clock, with the user's templates. */
+int term_delete_user(int enroll)
+{
+    int i = 0, j, k = 0;
+    while (i < term_user_count() && users[i].enroll != enroll) i++;
+    if (i == nusers) return 0;
+    memmove(&users[i], &users[i + 1], (nusers - i - 1) * sizeof users[0]);
+    nusers--;
+    for (j = 0; j < ntmpls; j++)
+        if (tmpls[j].enroll != enroll) tmpls[k++] = tmpls[j];
+    ntmpls = k;
+    return 1;
+}

@@ -12,3 +12,4 @@ int term_set_template(int enroll, int finger, const char *data);
 int term_log_count(void);
 int term_log(int i, int *enroll, int *verify, int *inout, int *year, int *month, int *day, int *hour, int *minute);
 int term_set_user(int enroll, int privilege, const char *name);
+int term_delete_user(int enroll);

@@ -1,5 +1,10 @@
 Public Class UploadTests
 
+    ''' <summary>Takes a user this class sent off the stand-in terminal, which the other tests share.</summary>
+    <Runtime.InteropServices.DllImport("LanroTerminal", EntryPoint:="term_delete_user")>
+    Private Shared Function DeleteFromTerminal(ByVal enroll As Integer) As Boolean
+    End Function
+
     ''' <summary>The upload dialog for the clock at ip, open on the employees of the database.</summary>
     Private Shared Function OpenUpload(ByVal ip As String) As LanroBex.Dai_Upload
         Dim d As New LanroBex.Dai_Upload With {.G8Name = "Front", .G8IP = ip, .G8Port = "5005", .G8MacNum = "1", .G8IDSub = "1",
@@ -21,12 +26,17 @@ Public Class UploadTests
         Sql("INSERT INTO USERINFO (Badgenumber, Name, privilege) VALUES ('711', 'Up One', 1), ('712', 'Up Two', 0), ('713', 'Up Three', 0)")
         Sql("INSERT OR REPLACE INTO TEMPLATE (Badgenumber, FINGERID, TEMPLATE) VALUES ('711', 0, ?), ('711', 3, ?), ('712', 0, ?)",
             Text.Encoding.ASCII.GetBytes("T711F0"), Text.Encoding.ASCII.GetBytes("T711F3"), Text.Encoding.ASCII.GetBytes("T712F0"))
-        Using d = OpenUpload("127.0.0.1")
-            Tick(d, "711", "712")
-            d.btdownload.PerformClick()
-        End Using
-        Assert.Equal({"Up One", "Up Two", Nothing}, {711, 712, 713}.Select(Function(n) LanroBex.Stubs.Terminal.UserName(n)).ToArray())
-        Assert.Equal({"T711F0", "T711F3", "T712F0"}, {LanroBex.Stubs.Terminal.Template(711, 0), LanroBex.Stubs.Terminal.Template(711, 3), LanroBex.Stubs.Terminal.Template(712, 0)})
+        Try
+            Using d = OpenUpload("127.0.0.1")
+                Tick(d, "711", "712")
+                d.btdownload.PerformClick()
+            End Using
+            Assert.Equal({"Up One", "Up Two", Nothing}, {711, 712, 713}.Select(Function(n) LanroBex.Stubs.Terminal.UserName(n)).ToArray())
+            Assert.Equal({"T711F0", "T711F3", "T712F0"}, {LanroBex.Stubs.Terminal.Template(711, 0), LanroBex.Stubs.Terminal.Template(711, 3), LanroBex.Stubs.Terminal.Template(712, 0)})
+        Finally
+            DeleteFromTerminal(711)
+            DeleteFromTerminal(712)
+        End Try
     End Sub
 
     <Fact>
