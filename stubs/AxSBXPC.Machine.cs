@@ -1,18 +1,14 @@
 // Stand-in for the SBXPC terminal control (AxSBXPCLib.AxSBXPC): the members the machines screen
-// calls on it for a G2 clock, on the stand-in terminal (the hosting part is in AxControls.cs).
+// calls on it for a G2 clock, on the stand-in terminal (the hosting part is in AxControls.cs, the
+// connection in AxSBXPC.Upload.cs).
 using LanroBex.Stubs;
 
 namespace AxSBXPCLib
 {
     public partial class AxSBXPC
     {
-        bool machineConnected;
+        // machineConnected, ConnectTcpip and Disconnect are in AxSBXPC.Upload.cs.
         int machineUserPos;
-
-        public virtual bool ConnectTcpip(int dwMachineNumber, string lpszIPAddress, int dwPortNumber, int dwPassWord)
-            => machineConnected = Terminal.Connect(lpszIPAddress);
-
-        public virtual void Disconnect() => machineConnected = false;
 
         public virtual bool ReadAllUserID(int dwMachineNumber)
         {

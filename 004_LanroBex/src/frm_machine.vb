@@ -379,6 +379,21 @@ Partial Public Class frm_machine
     End Sub
 
     ''' <summary>
+    ''' Opens the upload dialog for the selected clock.
+    ''' </summary>
+    Private Sub btUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUpload.Click
+        If Not MachineSelected() Then Return
+        Dim d As New Dai_Upload
+        d.G8Name = mMachine("MachineAlias").ToString
+        d.G8IP = mMachine("IP").ToString
+        d.G8Port = mMachine("Port").ToString
+        d.G8MacNum = mMachine("MachineNumber").ToString
+        d.G8IDSub = mMachine("IDSub").ToString
+        d.G8MType = mMachine("MachineType").ToString
+        d.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>
     ''' Reads an attendance file from the selected clock's USB drive into the attendance records, as
     ''' the download dialogs write them (Zkmodule). A line holds, tab-separated: the user's number,
     ''' the date and time, the machine, in/out mode, verify mode and work code.

@@ -15,3 +15,4 @@ int term_delete_user(int enroll);
 void term_get_time(int *year, int *month, int *day, int *hour, int *minute, int *second, int *weekday);
 void term_set_time(int year, int month, int day, int hour, int minute, int second);
 void term_reset(void);
+int term_set_user(int enroll, int privilege, const char *name);

@@ -124,6 +124,20 @@ Public Class MachineTests
     End Sub
 
     <Fact>
+    Public Sub UploadOpensForTheSelectedMachine()
+        Using f = OpenScreen(3)
+            SelectFirstMachine(f)
+            Dim shown As String() = Nothing
+            Answer(AddressOf f.btUpload.PerformClick,
+                   Sub(d)
+                       Dim u = CType(d, LanroBex.Dai_Upload)
+                       shown = {u.txtname.Text, u.txtip.Text, u.txtport.Text, u.txtnum.Text}
+                   End Sub)
+            Assert.Equal({"Front", "127.0.0.1", "5005", "1"}, shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnAttendanceFileIsImportedFromUsb()
         ' In a folder of its own: Mono's file dialog can hang over a folder of many files.
         Dim file As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName, "1_attlog.dat")
