@@ -14,10 +14,11 @@ namespace SB100BPCLib
     // DispId -552), and that copy is the one built. This one stays out unless the symbol is defined.
 #if SB100BPCLIB_PIA_DSB100BPC
     /// <summary>
-    /// Keep members in this order and keep each DispId. There is no InterfaceType attribute, so the
-    /// runtime treats this ComImport interface as dual. Slot order then matters as much as the
-    /// DispIds do, and both must match the control's type library.
+    /// Keep members in this order and keep each DispId. The interface is declared IDispatch-only,
+    /// so the runtime makes every call through IDispatch by DispId, and each DispId must match the
+    /// control's type library.
     /// </summary>
+    [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImportAttribute()]
     [GuidAttribute("0CA7E8DF-E056-4021-9459-AFB25668A13C")]
     [TypeLibTypeAttribute(TypeLibTypeFlags.FDispatchable)]
