@@ -1,4 +1,4 @@
-// Stand-in for the SB100BPC ActiveX control (interface SB100BPCLib._DSB100BPC of 001_SB100BPCLib),
+// Stand-in for the SB100BPC ActiveX control (interface SB100BPCLib._DSB100BPC of SB100BPCLib),
 // hosted on a form and answering from the stand-in terminal (Terminal.cs). The members the program
 // calls work; the rest of the interface is not supported.
 using System;
