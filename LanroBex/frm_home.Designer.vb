@@ -38,7 +38,7 @@ Partial Class frm_home
         Me.bt_write = New System.Windows.Forms.Button()
         Me.bt_read = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.DataGridViewCi670 = New System.Windows.Forms.DataGridView()
+        Me.dgvPassTime = New System.Windows.Forms.DataGridView()
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.cmbVerifyMode = New System.Windows.Forms.ComboBox()
@@ -158,7 +158,7 @@ Partial Class frm_home
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
-        CType(Me.DataGridViewCi670, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvPassTime, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.fgTZ, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage6.SuspendLayout()
@@ -267,7 +267,7 @@ Partial Class frm_home
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.DataGridViewCi670)
+        Me.GroupBox2.Controls.Add(Me.dgvPassTime)
         Me.GroupBox2.Location = New System.Drawing.Point(17, 53)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(299, 227)
@@ -276,7 +276,7 @@ Partial Class frm_home
         Me.GroupBox2.Text = "Pass Time"
         Me.GroupBox2.Visible = False
         '
-        'DataGridViewCi670
+        'dgvPassTime
         '
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopCenter
         DataGridViewCellStyle7.BackColor = System.Drawing.SystemColors.Control
@@ -285,13 +285,13 @@ Partial Class frm_home
         DataGridViewCellStyle7.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle7.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle7.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.DataGridViewCi670.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle7
-        Me.DataGridViewCi670.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridViewCi670.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.timenum, Me.start, Me.[out]})
-        Me.DataGridViewCi670.Location = New System.Drawing.Point(7, 20)
-        Me.DataGridViewCi670.Name = "DataGridViewCi670"
-        Me.DataGridViewCi670.Size = New System.Drawing.Size(285, 201)
-        Me.DataGridViewCi670.TabIndex = 0
+        Me.dgvPassTime.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle7
+        Me.dgvPassTime.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvPassTime.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.timenum, Me.start, Me.[out]})
+        Me.dgvPassTime.Location = New System.Drawing.Point(7, 20)
+        Me.dgvPassTime.Name = "dgvPassTime"
+        Me.dgvPassTime.Size = New System.Drawing.Size(285, 201)
+        Me.dgvPassTime.TabIndex = 0
         '
         'NumericUpDown1
         '
@@ -1559,7 +1559,7 @@ Partial Class frm_home
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()
         Me.GroupBox2.ResumeLayout(False)
-        CType(Me.DataGridViewCi670, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvPassTime, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.fgTZ, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage6.ResumeLayout(False)

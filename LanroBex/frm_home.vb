@@ -11,7 +11,7 @@ Partial Public Class frm_home
     Friend WithEvents bt_write As System.Windows.Forms.Button
     Friend WithEvents bt_read As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents DataGridViewCi670 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgvPassTime As System.Windows.Forms.DataGridView
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents cmbVerifyMode As System.Windows.Forms.ComboBox
