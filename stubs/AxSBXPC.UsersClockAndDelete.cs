@@ -1,13 +1,13 @@
 // Stand-in for the SBXPC terminal control (AxSBXPCLib.AxSBXPC): the members the machines screen
 // calls on it for a G2 clock, on the stand-in terminal (the hosting part is in AxControls.cs, the
-// connection in AxSBXPC.Upload.cs).
+// connection in AxSBXPC.ConnectionAndWrites.cs).
 using LanroBex.Stubs;
 
 namespace AxSBXPCLib
 {
     public partial class AxSBXPC
     {
-        // machineConnected, ConnectTcpip and Disconnect are in AxSBXPC.Upload.cs.
+        // machineConnected, ConnectTcpip and Disconnect are in AxSBXPC.ConnectionAndWrites.cs.
         int machineUserPos;
 
         public virtual bool ReadAllUserID(int dwMachineNumber)
