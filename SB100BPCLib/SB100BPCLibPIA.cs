@@ -427,10 +427,10 @@ namespace SB100BPCLib
         /// </summary>
         private void Init()
         {
-            IConnectionPoint val0 = null;
+            IConnectionPoint connectionPoint = null;
             Guid id = new Guid("{04182A9C-4E65-496F-A99E-02F109782AD8}");
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref id, out val0);
-            this.m_ConnectionPoint = val0;
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref id, out connectionPoint);
+            this.m_ConnectionPoint = connectionPoint;
             // This list is created only after the lookup succeeds. If FindConnectionPoint throws,
             // the sink list stays null.
             this.m_aEventSinkHelpers = new ArrayList();

@@ -11,9 +11,9 @@ namespace SB100PCLib {
         
         public int m_dwCookie;
         
-        public void OnReceiveEvent(int a, int b, int c) {
+        public void OnReceiveEvent(int M_No, int evType, int evData) {
             if ((this.m_OnReceiveEventDelegate != null)) {
-                this.m_OnReceiveEventDelegate(a, b, c);
+                this.m_OnReceiveEventDelegate(M_No, evType, evData);
                 return;
             }
         }
