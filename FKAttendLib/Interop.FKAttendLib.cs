@@ -35,7 +35,7 @@ namespace FKAttendLib
 			// exactly; if it does not match, the call throws a COMException.
 			Guid dispidLocal = new Guid(new byte[]{220,144,209,102,140,47,119,79,151,47,253,107,222,72,167,113});
 			m_ConnectionPointContainer.FindConnectionPoint(ref dispidLocal, out pLocalConnectionPoint);
-			m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) pLocalConnectionPoint;
+			m_ConnectionPoint = pLocalConnectionPoint;
 			// Each Init replaces the list of sink helpers with a new, empty one.
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
