@@ -11,9 +11,9 @@ namespace SB100PCLib {
         
         public int m_dwCookie;
         
-        public void OnReceiveEvent(int a, int b, int c) {
+        public void OnReceiveEvent(int M_No, int evType, int evData) {
             if ((this.m_OnReceiveEventDelegate != null)) {
-                this.m_OnReceiveEventDelegate(a, b, c);
+                this.m_OnReceiveEventDelegate(M_No, evType, evData);
                 return;
             }
         }
@@ -58,7 +58,7 @@ namespace SB100PCLib {
             // A failed lookup throws before m_ConnectionPoint is set, so the next add retries
             // Init.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid, out tempConnectionPoint);
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tempConnectionPoint));
+            this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
