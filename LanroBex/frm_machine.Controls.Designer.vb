@@ -75,5 +75,5 @@ Partial Class frm_machine
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents btEnroll As System.Windows.Forms.Button
+    Friend WithEvents btdeleteUser As System.Windows.Forms.Button
 End Class

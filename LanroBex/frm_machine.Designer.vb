@@ -86,11 +86,11 @@ Partial Class frm_machine
         Me.TabPage9 = New System.Windows.Forms.TabPage
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.btEnroll = New System.Windows.Forms.Button
+        Me.btdeleteUser = New System.Windows.Forms.Button
         Me.btdeleteAdmin = New System.Windows.Forms.Button
         Me.btclose = New System.Windows.Forms.Button
         Me.btrestart = New System.Windows.Forms.Button
-        Me.btkeep = New System.Windows.Forms.Button
+        Me.btdeleteAll = New System.Windows.Forms.Button
         Me.btcleareGlog = New System.Windows.Forms.Button
         Me.ProgressBar2 = New System.Windows.Forms.ProgressBar
         Me.TabPage10 = New System.Windows.Forms.TabPage
@@ -901,11 +901,11 @@ Partial Class frm_machine
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.btEnroll)
+        Me.GroupBox2.Controls.Add(Me.btdeleteUser)
         Me.GroupBox2.Controls.Add(Me.btdeleteAdmin)
         Me.GroupBox2.Controls.Add(Me.btclose)
         Me.GroupBox2.Controls.Add(Me.btrestart)
-        Me.GroupBox2.Controls.Add(Me.btkeep)
+        Me.GroupBox2.Controls.Add(Me.btdeleteAll)
         Me.GroupBox2.Controls.Add(Me.btcleareGlog)
         Me.GroupBox2.Location = New System.Drawing.Point(19, 30)
         Me.GroupBox2.Name = "GroupBox2"
@@ -913,14 +913,14 @@ Partial Class frm_machine
         Me.GroupBox2.TabIndex = 11
         Me.GroupBox2.TabStop = False
         '
-        'btEnroll
+        'btdeleteUser
         '
-        Me.btEnroll.Location = New System.Drawing.Point(14, 77)
-        Me.btEnroll.Name = "btEnroll"
-        Me.btEnroll.Size = New System.Drawing.Size(113, 25)
-        Me.btEnroll.TabIndex = 16
-        Me.btEnroll.Text = "ลบผู้ใช้"
-        Me.btEnroll.UseVisualStyleBackColor = True
+        Me.btdeleteUser.Location = New System.Drawing.Point(14, 77)
+        Me.btdeleteUser.Name = "btdeleteUser"
+        Me.btdeleteUser.Size = New System.Drawing.Size(113, 25)
+        Me.btdeleteUser.TabIndex = 16
+        Me.btdeleteUser.Text = "ลบผู้ใช้"
+        Me.btdeleteUser.UseVisualStyleBackColor = True
         '
         'btdeleteAdmin
         '
@@ -949,15 +949,15 @@ Partial Class frm_machine
         Me.btrestart.Text = "รีสตาร์ทเครื่อง"
         Me.btrestart.UseVisualStyleBackColor = True
         '
-        'btkeep
+        'btdeleteAll
         '
-        Me.btkeep.ForeColor = System.Drawing.Color.Red
-        Me.btkeep.Location = New System.Drawing.Point(133, 78)
-        Me.btkeep.Name = "btkeep"
-        Me.btkeep.Size = New System.Drawing.Size(134, 25)
-        Me.btkeep.TabIndex = 15
-        Me.btkeep.Text = "ลบ Log, ลายนิ้วมือ,ชื่อ,ทั้งหมด"
-        Me.btkeep.UseVisualStyleBackColor = True
+        Me.btdeleteAll.ForeColor = System.Drawing.Color.Red
+        Me.btdeleteAll.Location = New System.Drawing.Point(133, 78)
+        Me.btdeleteAll.Name = "btdeleteAll"
+        Me.btdeleteAll.Size = New System.Drawing.Size(134, 25)
+        Me.btdeleteAll.TabIndex = 15
+        Me.btdeleteAll.Text = "ลบ Log, ลายนิ้วมือ,ชื่อ,ทั้งหมด"
+        Me.btdeleteAll.UseVisualStyleBackColor = True
         '
         'btcleareGlog
         '

@@ -41,7 +41,7 @@ Partial Public Class frm_machine
     Friend WithEvents btdownloadfinger As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents bteditmac As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btfUSB As System.Windows.Forms.ToolStripButton
-    Friend WithEvents btkeep As System.Windows.Forms.Button
+    Friend WithEvents btdeleteAll As System.Windows.Forms.Button
     Friend WithEvents btrestart As System.Windows.Forms.Button
     Friend WithEvents btupload2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents txtconnect As System.Windows.Forms.Label
@@ -270,7 +270,7 @@ Partial Public Class frm_machine
     ''' <summary>
     ''' Deletes the user chosen in DataGridView1 from the clock, then lists the clock's users again.
     ''' </summary>
-    Private Sub btEnroll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btEnroll.Click
+    Private Sub btdeleteUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btdeleteUser.Click
         If Not MachineSelected() Then Return
         If DataGridView1.CurrentRow Is Nothing Then
             ListBox1.Items.Add(txtSelectUser)
@@ -291,7 +291,7 @@ Partial Public Class frm_machine
             Case 4
                 deleted = SB100BPC45.DeleteEnrollData(mMachineNumber, mdwEnrollNumber, mMachineNumber, 12)
         End Select
-        ListBox1.Items.Add(btEnroll.Text & " " & txtCodeTH & mdwEnrollNumber & " : " & deleted)
+        ListBox1.Items.Add(btdeleteUser.Text & " " & txtCodeTH & mdwEnrollNumber & " : " & deleted)
         CallUserOnMachine()
         CloseMachine()
     End Sub

@@ -114,7 +114,7 @@ Public Class MachineTests
                 Assert.Equal({"1 Somchai Dee", "2 Malee Sukjai", "3 Anan Wong"}, listed())
                 f.DataGridView1.CurrentCell = f.DataGridView1.Rows(2).Cells(0)
                 f.TabControl3.SelectedTab = f.TabPage9
-                f.btEnroll.PerformClick()
+                f.btdeleteUser.PerformClick()
                 Assert.Equal({"1 Somchai Dee", "2 Malee Sukjai"}, listed())
                 Assert.Null(LanroBex.Stubs.Terminal.UserName(3))
             Finally
