@@ -1925,7 +1925,7 @@ lableex:
     ''' Opposite direction: each byte becomes one character, and bytes above 127 decode as '?'.
     ''' There is no Try, so a Nothing array throws to the caller.
     ''' </summary>
-    Private Function StrToByteArray(ByVal dbytes As Byte()) As String
+    Private Function ByteArrayToStr(ByVal dbytes As Byte()) As String
         Dim encoding As New System.Text.ASCIIEncoding()
         Dim ddnum As String = encoding.GetString(dbytes)
         Return ddnum

@@ -260,14 +260,13 @@ exitforms:
 
     End Function
     ''' <summary>
-    ''' The two StrToByteArray overloads differ only by parameter type. This one goes from string to
-    ''' bytes, and the other goes back.
+    ''' StrToByteArray goes from string to bytes, and ByteArrayToStr below goes back.
     ''' </summary>
     Private Function StrToByteArray(ByVal str As String) As Byte()
         Dim encoding As New System.Text.ASCIIEncoding()
         Return encoding.GetBytes(str)
     End Function
-    Private Function StrToByteArray(ByVal dbytes As Byte()) As String
+    Private Function ByteArrayToStr(ByVal dbytes As Byte()) As String
         Dim encoding As New System.Text.ASCIIEncoding()
         Dim str As String
         str = encoding.GetString(dbytes)
