@@ -1578,11 +1578,11 @@ lableeex:
             Catch ex As Exception
 
             End Try
-            If istr <> 1 Then
+            If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                 GoTo lableex
             End If
             istr = FK_ReadAllUserID(nHandleindex)
-            If istr <> 1 Then
+            If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                 Try
                     istr = FK_EnableDevice(nHandleindex, 1)
                 Catch ex As Exception
@@ -1594,12 +1594,12 @@ lableeex:
                 While True
                     Try
                         istr = FK_GetAllUserID(nHandleindex, sEnrollnumber, mReserved, iWorkCode, nEnable)
-                        If istr <> 1 Then
+                        If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                             ' RUNERR_DATAARRAY_END is the normal end of the list and shows the
                             ' completion message. Any other code except 1 also ends the loop, but
                             ' without that message.
                             If istr = FK_ENUMERRORCODE.RUNERR_DATAARRAY_END Then
-                                istr = 1
+                                istr = FK_ENUMERRORCODE.RUN_SUCCESS
                                 SetLisboxText(txtOperationTH, ListBox1)
                                 Exit While
                             End If
@@ -1693,7 +1693,7 @@ lableex:
                 ' whole download jumps to lableex, which sets 1 and disconnects.
                 istr = FK_EnableDevice(nHandleindex, 1)
                 istr = FK_EnableDevice(nHandleindex, 0)
-                If istr <> 1 Then
+                If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                     GoTo lableex
                 End If
 
@@ -1702,7 +1702,7 @@ lableex:
                 Catch
 
                 End Try
-                If istr <> 1 Then
+                If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                     SetLisboxText(ReturnResultPrint(istr), ListBox1)
                     ' A failed log load is reported through ReturnResultPrint, and the fingerprint
                     ' and name sections still run afterwards.
@@ -1710,9 +1710,9 @@ lableex:
                 Else
                     While True
                         istr = FK_GetGeneralLogData(nHandleindex, sEnrollnumber, iVerifyMode, iInOutMode, dtLogTime)
-                        If istr <> 1 Then
+                        If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                             If istr = FK_ENUMERRORCODE.RUNERR_DATAARRAY_END Then
-                                istr = 1
+                                istr = FK_ENUMERRORCODE.RUN_SUCCESS
                                 Exit While
                             End If
                             Exit While
@@ -1751,9 +1751,9 @@ lableex:
                         istr = FK_EnableDevice(nHandleindex, 0)
                         ' Jumps to lableenable, which sets the clock back to 1 before the name
                         ' section starts.
-                        If istr <> 1 Then GoTo lableenable
+                        If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then GoTo lableenable
                         istr = FK_ReadAllUserID(nHandleindex)
-                        If istr <> 1 Then
+                        If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                             FK_EnableDevice(nHandleindex, 1)
                         Else
                             Try
@@ -1766,9 +1766,9 @@ lableex:
                                         istr = FK_GetAllUserID(nHandleindex, sEnrollnumber, mReserved, iWorkCode, nEnable)
                                     Catch ex2 As Exception
                                     End Try
-                                    If istr <> 1 Then
+                                    If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                                         If istr = FK_ENUMERRORCODE.RUNERR_DATAARRAY_END Then
-                                            istr = 1
+                                            istr = FK_ENUMERRORCODE.RUN_SUCCESS
                                         End If
                                         Exit While
                                     End If
@@ -1780,9 +1780,9 @@ lableex:
                                         istr = FK_GetEnrollDataWithString(nHandleindex, sEnrollnumber, mReserved, iWorkCode, sEnrollnumber_s)
                                     Catch ex2 As Exception
                                     End Try
-                                    If istr <> 1 Then
+                                    If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                                         If istr = FK_ENUMERRORCODE.RUNERR_DATAARRAY_END Then
-                                            istr = 1
+                                            istr = FK_ENUMERRORCODE.RUN_SUCCESS
                                             Exit While
                                         End If
                                         Exit While
@@ -1825,7 +1825,7 @@ lableenable:
                     SetLisboxText(txtStartDownload, ListBox1)
                     Try
                         istr = FK_ReadAllUserID(nHandleindex)
-                        If istr <> 1 Then
+                        If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                             SetLisboxText(ReturnResultPrint(istr), ListBox1)
                             FK_EnableDevice(nHandleindex, 1)
 
@@ -1835,9 +1835,9 @@ lableenable:
                             ' ends the name pass.
                             While True
                                 istr = FK_GetAllUserID(nHandleindex, sEnrollnumber, mReserved, iWorkCode, nEnable)
-                                If istr <> 1 Then
+                                If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                                     If istr = FK_ENUMERRORCODE.RUNERR_DATAARRAY_END Then
-                                        istr = 1
+                                        istr = FK_ENUMERRORCODE.RUN_SUCCESS
                                     End If
                                     Exit While
                                 End If
@@ -1850,7 +1850,7 @@ lableenable:
                                 End Try
                                 ' A failed name read skips only this user, and enumeration
                                 ' continues with the next ID.
-                                If istr <> 1 Then
+                                If istr <> FK_ENUMERRORCODE.RUN_SUCCESS Then
                                     Continue While
                                 End If
                                 Try
