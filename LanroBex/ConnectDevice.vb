@@ -23,9 +23,7 @@ Module ConnectDevice
     ''' </summary>
     Public Function ConnectG8(ByVal sIP As String, ByVal sMachine As Integer, ByVal sPort As Integer) As Integer
         Try
-            Dim rs As Boolean
-            rs = callGseries8.OpenCommPort(sMachine, 115200, sMachine, sIP, sPort, 0, 1)
-            If rs = True Then
+            If callGseries8.OpenCommPort(sMachine, 115200, sMachine, sIP, sPort, 0, 1) = True Then
                 Return -1
             End If
             Return 0

@@ -1927,8 +1927,7 @@ lableex:
     ''' </summary>
     Private Function ByteArrayToStr(ByVal dbytes As Byte()) As String
         Dim encoding As New System.Text.ASCIIEncoding()
-        Dim ddnum As String = encoding.GetString(dbytes)
-        Return ddnum
+        Return encoding.GetString(dbytes)
     End Function
 
 #End Region

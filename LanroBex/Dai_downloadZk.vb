@@ -268,9 +268,7 @@ exitforms:
     End Function
     Private Function ByteArrayToStr(ByVal dbytes As Byte()) As String
         Dim encoding As New System.Text.ASCIIEncoding()
-        Dim str As String
-        str = encoding.GetString(dbytes)
-        Return str
+        Return encoding.GetString(dbytes)
     End Function
 
     ''' <summary>
