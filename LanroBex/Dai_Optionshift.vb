@@ -51,8 +51,8 @@ Partial Public Class Dai_Optionshift
 
     ''' <summary>
     ''' Labels every control from mdtext, then loads the schedule list. The two steps sit in
-    ''' separate Try blocks, so a labeling failure still lets the schedules load. Errors in either
-    ''' step are swallowed and the form opens anyway.
+    ''' separate Try blocks, so a labeling failure still lets the schedules load. Labeling errors
+    ''' are swallowed, a schedule-loading error is shown in a message, and the form opens anyway.
     ''' </summary>
     Private Sub Dai_Optionshift_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' One exception here, such as Tab3 having fewer than seven pages or a grid having fewer
@@ -209,7 +209,7 @@ Partial Public Class Dai_Optionshift
             Application.DoEvents()
             CallShiff()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
