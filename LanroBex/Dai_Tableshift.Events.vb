@@ -229,16 +229,16 @@ Partial Public Class Dai_Tableshift
     End Sub
 
     ''' <summary>
-    ''' This attempts to mark every entry of CheckedListBox2 through its CheckedItems collection.
+    ''' This attempts to mark every entry of CheckedListBox2 through SetItemChecked.
     ''' Any exception ends the loop and is discarded here.
     ''' </summary>
     Private Sub ListCheckbox()
         Try
 
-            ' The loop bound comes from Items.Count while the writes go to CheckedItems, so the
-            ' two collections must line up for every index to be reached.
+            ' The loop bound comes from Items.Count and each index is checked through
+            ' SetItemChecked, so every entry is reached.
             For I As Integer = 0 To CheckedListBox2.Items.Count - 1
-                CheckedListBox2.CheckedItems.Item(I) = True 'ให้กด check ทุก ตัว
+                CheckedListBox2.SetItemChecked(I, True) 'ให้กด check ทุก ตัว
             Next
         Catch ex As Exception
 
