@@ -178,7 +178,7 @@ Partial Public Class Dai_Upload
         Try
             MachineAll()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Try
             ' The log entry uses the form caption, so it stays after the caption is set from m42;
@@ -191,7 +191,7 @@ Partial Public Class Dai_Upload
         Try
             Call callvalIP()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -214,7 +214,7 @@ Partial Public Class Dai_Upload
 
             CallEmployee()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -370,6 +370,7 @@ Partial Public Class Dai_Upload
         Try
             CallEmployee()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -379,6 +380,7 @@ Partial Public Class Dai_Upload
         Try
             CallEmployee()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
