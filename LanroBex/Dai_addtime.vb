@@ -58,6 +58,8 @@ Public Class Dai_addtime
             DBConn.Dispose()
 
         Catch ex As Exception
+            If DBConn.State = ConnectionState.Open Then DBConn.Close()
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -93,7 +95,7 @@ Public Class Dai_addtime
             AdpCbo.Fill(dtsCbo, "Tdp")
             If DBConn.State = ConnectionState.Open Then DBConn.Close()
 
-            ' An empty result leaves txtemployee bound to the list it already held.
+            ' An empty result clears txtemployee.
             If dtsCbo.Tables(0).Rows.Count <> 0 Then
                 txtemployee.DataSource = dtsCbo.Tables(0)
                 ' The SELECT order makes Name column 0 and USERID column 1, the reverse of the
@@ -101,8 +103,11 @@ Public Class Dai_addtime
                 txtemployee.ValueMember = dtsCbo.Tables(0).Columns(1).ColumnName
                 txtemployee.DisplayMember = dtsCbo.Tables(0).Columns(0).ColumnName
 
+            Else
+                txtemployee.DataSource = Nothing
             End If
         Catch ex As Exception
+            If DBConn.State = ConnectionState.Open Then DBConn.Close()
 
         End Try
     End Function

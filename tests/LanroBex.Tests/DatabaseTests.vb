@@ -35,7 +35,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub AddtimeOpensFromTheMenuWithTheDepartmentsAndTheChosenDepartmentsEmployees()
-        Sql("INSERT INTO DEPARTMENTS (DEPTNAME) VALUES ('Sales'), ('Stock')")
+        Sql("INSERT INTO DEPARTMENTS (DEPTNAME) VALUES ('Sales'), ('Stock'), ('Empty')")
         Dim sales = Sql("SELECT DEPTID FROM DEPARTMENTS WHERE DEPTNAME='Sales' ORDER BY DEPTID DESC").Rows(0)(0)
         Dim stock = Sql("SELECT DEPTID FROM DEPARTMENTS WHERE DEPTNAME='Stock' ORDER BY DEPTID DESC").Rows(0)(0)
         Sql("INSERT INTO USERINFO (Badgenumber, Name, DEFAULTDEPTID) VALUES ('1', 'Anan', ?), ('2', 'Boon', ?)", sales, stock)
@@ -51,6 +51,8 @@ Public Class DatabaseTests
             Assert.Equal({"Anan"}, f.txtemployee.Items.Cast(Of DataRowView).Select(Function(r) r("Name").ToString).ToArray())
             f.txtdept.SelectedValue = stock
             Assert.Equal({"Boon"}, f.txtemployee.Items.Cast(Of DataRowView).Select(Function(r) r("Name").ToString).ToArray())
+            f.txtdept.SelectedValue = Sql("SELECT DEPTID FROM DEPARTMENTS WHERE DEPTNAME='Empty' ORDER BY DEPTID DESC").Rows(0)(0)
+            Assert.Empty(f.txtemployee.Items)
         Finally
             main.Close()
         End Try
