@@ -147,6 +147,7 @@ Partial Public Class Dai_downloadG8
             Conn.Dispose()
             Conn = Nothing
         Catch ex As Exception
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
     End Sub
 
@@ -201,10 +202,10 @@ Partial Public Class Dai_downloadG8
                             Try
                                 SetLisboxText("รหัสพนักงาน :" & mdwCardNo & " วันที่ :" & mdwYear & "/" & Format(mdwMonth, "0#") & "/" & Format(mdwDay, "0#") & " " & Format(mdwHour, "0#") & ":" & Format(mdwMinute, "0#"), ListBox1)
                                 Dim state As Boolean
-                                ' The verify mode is fixed at 1. The date is parsed from text as
-                                ' in the other log loops, and a record that fails is skipped
-                                ' silently.
-                                state = callzk.INserUserINFO(mdwCardNo, 1, mMachineNumber, Convert.ToDateTime(mdwYear.ToString & "/" & mdwMonth.ToString & "/" & mdwDay.ToString & " " & mdwHour.ToString & ":" & mdwMinute.ToString), "", "")
+                                ' The verify mode is fixed at 1. The date is built from the
+                                ' clock's fields as in the other log loops, and a record that fails
+                                ' is skipped silently.
+                                state = callzk.INserUserINFO(mdwCardNo, 1, mMachineNumber, New DateTime(mdwYear, mdwMonth, mdwDay, mdwHour, mdwMinute, 0), "", "")
                                 If state = True Then
                                 End If
                             Catch ex As Exception
@@ -240,7 +241,7 @@ pineV10:
                                         Dim state As Boolean
                                         ' If E5msg is still Nothing, StrToByteArray returns
                                         ' Nothing and that is what gets passed on.
-                                        state = callzk.INserUserINFOFBG8(mdwEnrollNumber, Mtype, mMachineNumber, mdwFingerIndex, mdwTmpLength, StrToByteArray(E5msg))
+                                        If readState = True Then state = callzk.INserUserINFOFBG8(mdwEnrollNumber, Mtype, mMachineNumber, mdwFingerIndex, mdwTmpLength, StrToByteArray(E5msg))
                                         If state = True Then
                                         End If
                                     Catch ex As Exception
@@ -365,7 +366,7 @@ Label7:
                             Try
                                 SetLisboxText("รหัสพนักงาน :" & mdwCardNo & " วันที่ :" & machineyear & "/" & Format(machinemonth, "0#") & "/" & Format(machineday, "0#") & " " & Format(machinehour, "0#") & ":" & Format(machineminute, "0#"), ListBox1)
                                 Dim state As Boolean
-                                state = callzk.INserUserINFO(mdwCardNo, 1, mMachineNumber, Convert.ToDateTime(machineyear.ToString & "/" & machinemonth.ToString & "/" & machineday.ToString & " " & machinehour.ToString & ":" & machineminute.ToString), "", "")
+                                state = callzk.INserUserINFO(mdwCardNo, 1, mMachineNumber, New DateTime(machineyear, machinemonth, machineday, machinehour, machineminute, 0), "", "")
                                 If state = True Then
                                 End If
                             Catch ex As Exception
@@ -589,7 +590,7 @@ Label1:
                                     readState = callGseries8.GetEnrollData(mMachineNumber, mdwCardNo, mMachineNumber, mdwFingerIndex, mdwTmpLength, E5msg, glngEnrollPData)
                                     Try
                                         Dim state As Boolean
-                                        state = callzk.INserUserINFOFBG8(mdwCardNo, Mtype, mMachineNumber, mdwFingerIndex, mdwTmpLength, StrToByteArray(E5msg))
+                                        If readState = True Then state = callzk.INserUserINFOFBG8(mdwCardNo, Mtype, mMachineNumber, mdwFingerIndex, mdwTmpLength, StrToByteArray(E5msg))
                                         If state = True Then
                                         End If
                                     Catch ex As Exception
@@ -1152,7 +1153,7 @@ ex:
                     CheckBoxinGridview = True
                     Return CheckBoxinGridview
                 Else
-                    Return CheckBoxinGridview
+                    CheckBoxinGridview = False
                 End If
             Next
             CheckBoxinGridview = False
@@ -1281,8 +1282,8 @@ ex:
         Try
 
             SetLisboxText("กำลังเชื่อมต่ออุปกรณ์...IP Address :" & sIpaddress & "Port:" & mPorts, ListBox1)
-            ' bIsConnectedZk goes back to False only after a failed Connect_Net. Once True, the
-            ' existing connection is reused without checking that it is still open.
+            ' bIsConnectedZk goes back to False after a failed Connect_Net or a finished download.
+            ' Once True, the existing connection is reused without checking that it is still open.
             If bIsConnectedZk = True Then
                 SetLisboxText("เชื่อมต่อแล้ว เริ่มดาวร์โหลดข้อมูล...", ListBox1)
             Else
@@ -1405,11 +1406,10 @@ lableex:
                                 Dim state As Boolean
 
                                 ' The clock's verify mode, in/out mode and machine number are
-                                ' stored. The date text is built as year/month/day hour:minute and
-                                ' parsed by Convert.ToDateTime under the current culture. A record
-                                ' that fails to parse or insert is dropped without a message and
-                                ' the loop goes on.
-                                state = callzk.INserUserINFO(sdwEnrollNumber, idwVerifyMode, idwEMachineNumber, Convert.ToDateTime(iYear.ToString & "/" & iMonth.ToString & "/" & iDay.ToString & " " & iHour.ToString & ":" & iMinute.ToString), idwInOutMode, "")
+                                ' stored. The date is built from the clock's year, month, day, hour
+                                ' and minute, whatever the computer's culture. A record that fails
+                                ' to insert is dropped without a message and the loop goes on.
+                                state = callzk.INserUserINFO(sdwEnrollNumber, idwVerifyMode, idwEMachineNumber, New DateTime(iYear, iMonth, iDay, iHour, iMinute, 0), idwInOutMode, "")
                                 If state = True Then
                                 End If
                             Catch ex As Exception
@@ -1446,6 +1446,7 @@ lableex:
                     sdwCount1 = 0
                     SetLisboxText("-----------------------", ListBox1)
                     SetLisboxText("เริ่มอ่านข้อมูลลายนิ้วมือ...", ListBox1)
+                    axCZKEM1.ReadAllUserID(mMachineNumber)
                     axCZKEM1.ReadAllTemplate(mMachineNumber)
                     Try
                         ' In zkemkeeper's SSR_GetAllUserInfo the third argument receives the name
@@ -1491,6 +1492,7 @@ lableex:
 
                 SetLisboxText("-----------------------", ListBox1)
                 SetLisboxText("เริ่มอ่านชื่อ...", ListBox1)
+                axCZKEM1.ReadAllUserID(mMachineNumber)
                 axCZKEM1.ReadAllTemplate(mMachineNumber)
                 While axCZKEM1.SSR_GetAllUserInfo(mMachineNumber, sdwEnrollNumber, sEmName, strdwName, iPrivilege, bEnabled)
                     Try
@@ -1514,6 +1516,8 @@ lableex:
             SetButtonEnable(True, btdownload)
             SetProgressEnable(False, ProgressBar1)
             SetGroupboxEnable(True, GroupBox1)
+            axCZKEM1.Disconnect()
+            bIsConnectedZk = False
             newThread.Abort()
             SetLisboxText("--สิ้นสุดการอ่านชื่อ--", ListBox1)
         Catch ex As Exception
@@ -1525,6 +1529,8 @@ lableeex:
         SetButtonEnable(True, btdownload)
         SetProgressEnable(False, ProgressBar1)
         SetGroupboxEnable(True, GroupBox1)
+        axCZKEM1.Disconnect()
+        bIsConnectedZk = False
         newThread.Abort()
     End Function
 #End Region
