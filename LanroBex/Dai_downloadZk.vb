@@ -75,10 +75,10 @@ Public Class Dai_downloadZk
         dt.Columns.Add("Name", GetType(String))
 
         DataGridView1.DataSource = Nothing
+        Dim strConn1 As New OleDbConnection
         Try
             Dim da As OleDb.OleDbDataAdapter
             Dim sSql As String = ""
-            Dim strConn1 As New OleDbConnection
             strConn1 = New OleDbConnection(clsConn.strCon)
             If strConn1.State = ConnectionState.Closed Then strConn1.Open()
             sSql = "Select Badgenumber,Name From USERINFO "
@@ -107,7 +107,7 @@ Public Class Dai_downloadZk
             strConn1.Dispose()
             strConn1 = Nothing
         Catch ex As Exception
-
+            If strConn1 IsNot Nothing Then strConn1.Dispose()
         End Try
     End Sub
 
@@ -157,19 +157,19 @@ Public Class Dai_downloadZk
 
                             SetLisboxText(sdwVerifyMode.ToString & ": " & sdwEnrollNumber.ToString & ": " & iWorkCode.ToString & "---" & sdwYear.ToString & "/" & sdwMonth.ToString & "/" & sdwDay.ToString & " " & sdwHour.ToString & ":" & sdwMinute.ToString, ListBox1)
                             Try
-                                ' The timestamp is rebuilt as text like "…/3/5 8:7" from month 3,
-                                ' day 5, hour 8, minute 7, and Convert.ToDateTime parses it with
-                                ' the current culture, so the stored value depends on the
+                                ' The timestamp is built directly from the year, month, day,
+                                ' hour and minute fields, so it does not depend on the
                                 ' machine's date settings.
-                                Dim uinfo1 As Boolean = callzk.INserUserINFO(sdwEnrollNumber, sdwVerifyMode, sdwInOutMode, Convert.ToDateTime(sdwYear.ToString & "/" & sdwMonth.ToString & "/" & sdwDay.ToString & " " & sdwHour.ToString & ":" & sdwMinute.ToString), iWorkCode, "")
+                                Dim uinfo1 As Boolean = callzk.INserUserINFO(sdwEnrollNumber, sdwVerifyMode, sdwInOutMode, New DateTime(sdwYear, sdwMonth, sdwDay, sdwHour, sdwMinute, 0), iWorkCode, "")
                                 If (uinfo1 = True) Then
                                 End If
                             Catch ex As Exception
-
+                                SetLisboxText("บันทึกข้อมูลไม่สำเร็จ พนักงานรหัส :" & sdwEnrollNumber & " " & ex.Message, ListBox1)
+                                Continue While
                             End Try
 
-                            ' This line is written for every record, whatever INserUserINFO
-                            ' returned or threw.
+                            ' This line is written for every record that did not throw, whatever
+                            ' INserUserINFO returned.
                             SetLisboxText("พนักงานรหัส :" & sdwEnrollNumber & "เรียบร้อยแล้ว", ListBox1)
                         End While
                     Else
@@ -202,6 +202,7 @@ Public Class Dai_downloadZk
                     ' Templates are loaded into SDK memory before the user loop, so GetUserTmpStr
                     ' can read them per user. sdwEnrollNumber is overwritten by each
                     ' GetAllUserInfo call.
+                    axCZKEM1.ReadAllUserID(mMachineNumber)
                     axCZKEM1.ReadAllTemplate(mMachineNumber)
                     Try
                         While axCZKEM1.GetAllUserInfo(mMachineNumber, sdwEnrollNumber, sName, sPassword, iPrivilege, bEnabled)
@@ -246,6 +247,8 @@ Public Class Dai_downloadZk
             SetButtonEnable(True, btbefordownoad)
             SetButtonEnable(True, btdownload)
             SetProgressEnable(False, ProgressBar1)
+            axCZKEM1.Disconnect()
+            bIsConnectedZk = False
             newThread.Abort()
         Catch ex As Exception
             GoTo exitenable
@@ -255,6 +258,8 @@ exitenable:
         SetButtonEnable(True, btbefordownoad)
         SetButtonEnable(True, btdownload)
         SetProgressEnable(False, ProgressBar1)
+        axCZKEM1.Disconnect()
+        bIsConnectedZk = False
         newThread.Abort()
 exitforms:
 
@@ -479,8 +484,8 @@ exitforms:
         SetProgressEnable(True, ProgressBar1)
         Try
             SetLisboxText("กำลังเชื่อมต่ออุปกรณ์...IP Address :" & sIpaddress & "Port:" & mPorts, ListBox1)
-            ' The connection flag is shared with EnrollZkData, so an earlier successful connect is
-            ' reused here without calling Connect_Net again.
+            ' The connection flag is shared with EnrollZkData, which clears it when it disconnects,
+            ' so an earlier listing's connect is reused here without calling Connect_Net again.
             If bIsConnectedZk = True Then
                 SetLisboxText("เชื่อมต่อแล้ว เริ่มดาวร์โหลดข้อมูล...", ListBox1)
             Else

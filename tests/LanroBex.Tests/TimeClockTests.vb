@@ -32,6 +32,27 @@ Public Class TimeClockTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Runs work with the program's threads in the Thai culture, whose calendar counts years in the
+    ''' Buddhist era.
+    ''' </summary>
+    Private Shared Sub InThai(work As Action)
+        Dim before = Thread.CurrentThread.CurrentCulture
+        Dim thai As New Globalization.CultureInfo("th-TH")
+        Thread.CurrentThread.CurrentCulture = thai
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = thai
+        Try
+            work()
+        Finally
+            Thread.CurrentThread.CurrentCulture = before
+            Globalization.CultureInfo.DefaultThreadCurrentCulture = Nothing
+        End Try
+    End Sub
+
+    Private Shared Function CheckTimes() As String()
+        Return Sql("SELECT Badgenumber, CHECKTIME FROM CHECKINOUT ORDER BY Badgenumber, CHECKTIME").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd HH:mm"))).ToArray()
+    End Function
+
     Private Shared Function Column(grid As DataGridView, name As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
     End Function
@@ -66,9 +87,8 @@ Public Class TimeClockTests
         Try
             dialog.CheckBox2.Checked = True
             dialog.CheckBox3.Checked = True
-            ClickAndWait(dialog, dialog.btdownload)
-            Assert.Equal({"1 2024-03-04 08:01", "1 2024-03-04 17:05", "2 2024-03-04 08:12"},
-                         Sql("SELECT Badgenumber, CHECKTIME FROM CHECKINOUT ORDER BY Badgenumber, CHECKTIME").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd HH:mm")))
+            InThai(Sub() ClickAndWait(dialog, dialog.btdownload))
+            Assert.Equal({"1 2024-03-04 08:01", "1 2024-03-04 17:05", "2 2024-03-04 08:12"}, CheckTimes())
             Assert.Equal({"1 0", "1 1", "2 0"}, Sql("SELECT Badgenumber, FINGERID FROM TEMPLATE ORDER BY Badgenumber, FINGERID").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
         Finally
             dialog.Close()
@@ -123,8 +143,8 @@ Public Class TimeClockTests
             ClickAndWait(dialog, dialog.btbefordownoad)
             Assert.Equal({"1", "2", "3"}, Column(dialog.DataGridView3, "Badgenumber"))
             dialog.CheckBox2.Checked = True
-            ClickAndWait(dialog, dialog.btdownload)
-            Assert.Equal(3, Sql("SELECT * FROM CHECKINOUT").Rows.Count)
+            InThai(Sub() ClickAndWait(dialog, dialog.btdownload))
+            Assert.Equal({"1 2024-03-04 08:01", "1 2024-03-04 17:05", "2 2024-03-04 08:12"}, CheckTimes())
             Assert.Equal(3, Sql("SELECT * FROM TEMPLATE").Rows.Count)
         Finally
             dialog.Close()
