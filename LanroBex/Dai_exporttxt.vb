@@ -119,10 +119,10 @@ Partial Public Class Dai_exporttxt
         Try
             If File.Exists(Application.StartupPath & "\" & FileName) Then
                 Try
-                    Dim stream As Stream = File.OpenRead(Application.StartupPath & "\" & FileName)
-                    Dim bFormatter As New BinaryFormatter
-                    TestLoan = CType(bFormatter.Deserialize(stream), Loan)
-                    stream.Close()
+                    Using stream As Stream = File.OpenRead(Application.StartupPath & "\" & FileName)
+                        Dim bFormatter As New BinaryFormatter
+                        TestLoan = CType(bFormatter.Deserialize(stream), Loan)
+                    End Using
 
 
                 Catch ex As Exception
@@ -202,7 +202,7 @@ Partial Public Class Dai_exporttxt
                         RadioButton7.Checked = False
                     End Try
                     Try
-                        RadioButton8.Checked = TestLoan._Texport4
+                        RadioButton8.Checked = TestLoan._Toption4
                     Catch ex As Exception
                         RadioButton8.Checked = False
                     End Try

@@ -18,6 +18,7 @@ Public Class Loan
     Public _Toption1 As Boolean
     Public _Toption2 As Boolean
     Public _Toption3 As Boolean
+    Public _Toption4 As Boolean
     Public _frontsymbol As Boolean
     Public _frontsymbolvalue As String
     Public _midlesymbol As Boolean
