@@ -259,13 +259,13 @@ Partial Public Class Dai_Tableshift
     ''' (SDAYS 1 to 6 for Monday to Saturday, 0 for Sunday) and that day's overtime settings.
     ''' </summary>
     Private Function PlanRows(ByVal vNumID As String) As DataRowCollection
-        Call clsConn.ConnectDBsql(clsConn.DBConn)
         Dim sqlTablevalue As String
         sqlTablevalue = "SELECT STARTTIME, ENDTIME, SDAYS, CSTBOvertime, STBOvertime, STOBOvertime, BEase,"
         sqlTablevalue &= " CSTAOvertime, STAOvertime, STOAOvertime, AEase FROM NUM_RUN_DEIL WHERE NUM_RUNID = ?"
         Dim Oada As New OleDb.OleDbDataAdapter(sqlTablevalue, clsConn.DBConn)
         Oada.SelectCommand.Parameters.AddWithValue("@NUM_RUNID", CInt(vNumID))
         Dim MyDataset As New DataSet
+        Call clsConn.ConnectDBsql(clsConn.DBConn)
         Oada.Fill(MyDataset, "Tdp")
         If clsConn.DBConn.State = ConnectionState.Open Then
             clsConn.DBConn.Close()
@@ -427,6 +427,7 @@ Partial Public Class Dai_Tableshift
             End If
             Me.Close()
         Catch ex As Exception
+            If clsConn.DBConn.State = ConnectionState.Open Then clsConn.DBConn.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -518,7 +518,9 @@ Partial Public Class frm_Table
             End If
 
         Catch ex As Exception
-
+            If clsConn.DBConn.State = ConnectionState.Open Then
+                clsConn.DBConn.Close()
+            End If
         End Try
     End Function
 
