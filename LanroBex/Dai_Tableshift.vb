@@ -69,6 +69,13 @@ Partial Public Class Dai_Tableshift
     Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     Dim IDshval As String
+    Dim sT1val, sST1val, sSTT1val As String
+    Dim sT2val, sST2val, sSTT2val As String
+    Dim sT3val, sST3val, sSTT3val As String
+    Dim sT4val, sST4val, sSTT4val As String
+    Dim sT5val, sST5val, sSTT5val As String
+    Dim sT6val, sST6val, sSTT6val As String
+    Dim sT7val, sST7val, sSTT7val As String
 
     ''' <summary>
     ''' The property is write-only, so other screens can pass the shift identifier in but can never
@@ -81,117 +88,115 @@ Partial Public Class Dai_Tableshift
         End Set
     End Property
     ''' <summary>
-    ''' Like every setter below it, this writes IDshval, the same field IDsh writes. Whichever of
-    ''' these properties a caller sets last decides what IDshval holds, so setting sT1 after IDsh
-    ''' replaces the shift identifier.
+    ''' Like every setter below it, this writes its own field, named after it with val added, so
+    ''' setting sT1 after IDsh leaves the shift identifier in IDshval.
     ''' </summary>
     Public WriteOnly Property sT1() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT1val = value
         End Set
     End Property
     Public WriteOnly Property sST1() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST1val = value
         End Set
     End Property
     Public WriteOnly Property sSTT1() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT1val = value
         End Set
     End Property
     Public WriteOnly Property sT2() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT2val = value
         End Set
     End Property
     Public WriteOnly Property sST2() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST2val = value
         End Set
     End Property
     Public WriteOnly Property sSTT2() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT2val = value
         End Set
     End Property
     Public WriteOnly Property sT3() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT3val = value
         End Set
     End Property
     Public WriteOnly Property sST3() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST3val = value
         End Set
     End Property
     Public WriteOnly Property sSTT3() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT3val = value
         End Set
     End Property
     Public WriteOnly Property sT4() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT4val = value
         End Set
     End Property
     Public WriteOnly Property sST4() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST4val = value
         End Set
     End Property
     Public WriteOnly Property sSTT4() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT4val = value
         End Set
     End Property
     Public WriteOnly Property sT5() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT5val = value
         End Set
     End Property
     Public WriteOnly Property sST5() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST5val = value
         End Set
     End Property
     Public WriteOnly Property sSTT5() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT5val = value
         End Set
     End Property
     Public WriteOnly Property sT6() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT6val = value
         End Set
     End Property
     Public WriteOnly Property sST6() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST6val = value
         End Set
     End Property
     Public WriteOnly Property sSTT6() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT6val = value
         End Set
     End Property
     Public WriteOnly Property sT7() As String
         Set(ByVal value As String)
-            IDshval = value
+            sT7val = value
         End Set
     End Property
     Public WriteOnly Property sST7() As String
         Set(ByVal value As String)
-            IDshval = value
+            sST7val = value
         End Set
     End Property
     ''' <summary>
-    ''' This is the last of the 22 setters that write IDshval. If a caller sets all of them in
-    ''' declaration order, from IDsh through sSTT7, IDshval ends up holding the sSTT7 value.
+    ''' This is the last of the 21 per-day setters; each keeps its value apart from IDshval.
     ''' </summary>
     Public WriteOnly Property sSTT7() As String
         Set(ByVal value As String)
-            IDshval = value
+            sSTT7val = value
         End Set
     End Property
 End Class
